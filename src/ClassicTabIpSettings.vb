@@ -1,0 +1,3 @@
+Public Class ClassicTabIpSettings
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class MainMenu
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class MainSettings
+    Inherits System.Windows.Forms.Form
+End Class

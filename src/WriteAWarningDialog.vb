@@ -1,0 +1,3 @@
+Public Class WriteAWarningDialog
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class WriteCWarningDialog
+    Inherits System.Windows.Forms.Form
+End Class
