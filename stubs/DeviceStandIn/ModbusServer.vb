@@ -61,6 +61,10 @@ Public Class ModbusServer
         Return True
     End Function
 
+    ''' <summary>Called when a client connects.</summary>
+    Protected Overridable Sub OnConnect()
+    End Sub
+
     Private Sub AcceptLoop()
         While Running
             Try
@@ -74,6 +78,7 @@ Public Class ModbusServer
     End Sub
 
     Private Sub Serve(ByVal Client As TcpClient)
+        OnConnect()
         Using Client
             Dim Stream As NetworkStream = Client.GetStream()
             Try
