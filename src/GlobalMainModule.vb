@@ -1,4 +1,3 @@
-Imports System.Net
 
 ''' <summary>
 ''' Values shared by the main window, the dialogs and the device access code: the Classic

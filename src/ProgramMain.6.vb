@@ -1,5 +1,3 @@
-Imports Modbus.Device
-Imports System.Net.Sockets
 
 Partial Public Class ProgramMain
     Inherits System.Windows.Forms.Form

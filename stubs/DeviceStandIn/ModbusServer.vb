@@ -1,9 +1,5 @@
 ' Part of the device stand-ins (stubs/): a Modbus TCP server on 127.0.0.1 holding registers
 ' by PDU address. The Classic and AXS stand-ins fill it and react to writes.
-Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Threading
 
 ''' <summary>
 ''' Answers read holding registers (3), write single register (6) and write multiple registers

@@ -1,7 +1,5 @@
 ' Stand-in for the Modbus.Device library (ModbusIpMaster), which no package registry here
 ' serves: a small Modbus TCP client with only the members the program calls.
-Imports System.IO
-Imports System.Net.Sockets
 
 Namespace Modbus.Device
 

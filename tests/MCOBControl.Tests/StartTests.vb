@@ -1,4 +1,3 @@
-Imports MCOBControl.My
 
 ''' <summary>Issue 2: the main window starts with the saved settings applied.</summary>
 Public Class StartTests

@@ -1,5 +1,3 @@
-Imports System.Runtime.ExceptionServices
-Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
