@@ -9,12 +9,6 @@ Public Class MainSettings
     End Sub
 
     Private Sub MainSettings_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Mono saves a setting still at its default as an empty value, and an empty String
-        ' setting then reads back empty at the next start. Giving each value to itself makes
-        ' every one saved as it is.
-        For Each Value As System.Configuration.SettingsPropertyValue In My.Settings.PropertyValues
-            Value.PropertyValue = Value.PropertyValue
-        Next
         My.Settings.Save()
         ' C1UpDateTime is in minutes and UpdateTime is in milliseconds. The first poll comes
         ' 5000 ms after closing; each later one UpdateTime after the last.
