@@ -1,7 +1,33 @@
+''' <summary>
+''' Clears a log of one Classic: the log picked is written as its code to register 4354 (1 daily
+''' logs, 2 lifetime totals) after connecting to CCL_Ip:CCL_Port and unlocking with CCL_PW.
+''' The fields are set before Show.
+''' </summary>
 Public Class ClearClassicLogs1
     Inherits System.Windows.Forms.Form
     Public CCL_Name As String
     Public CCL_Ip As String
     Public CCL_Port As Integer
     Public CCL_PW As Integer
+
+    Private Sub ClearClassicLogs1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Text = "Clear Logs,  " & CCL_Name
+    End Sub
+
+    Private Sub ClearLogsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearLogsButton.Click
+        Dim LogCode As Integer = 1
+        If LifetimeRadio.Checked Then LogCode = 2
+        ResultLabel.Text = ""
+        If ConnectClassicDll(CCL_Ip, CCL_Port) <> 1 Then
+            ResultLabel.Text = ClassicDllErrorText
+        ElseIf SetWritePasWrdClassic(CCL_PW) <> 1 Then
+            ResultLabel.Text = ClassicDllErrorText
+        ElseIf writeC16StringRegister(4354, CStr(LogCode)) = -1 Then
+            ResultLabel.Text = "Clear Logs Failed " & GetLastCProgramError()
+        Else
+            ResultLabel.Text = "Logs Cleared : " & LogCode
+        End If
+        DisconnectClassic()
+    End Sub
+
 End Class

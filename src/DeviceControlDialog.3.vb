@@ -384,7 +384,7 @@ Partial Public Class DeviceControlDialog
     ''' argument picks Aux 1 or Aux 2. The new value is built from the last value held in
     ''' ReturnedRegistersN(63), masked to 16 bits.
     ''' </summary>
-    Private Sub C1ControlAux1OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub C1ControlAux1OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C1ControlAux1OffRadio.CheckedChanged
         Dim RetVal As Integer
         If isInitialised Then
             ' CheckedChanged also fires on the radio that is being unchecked. Testing Checked
@@ -426,7 +426,7 @@ Partial Public Class DeviceControlDialog
         End If
     End Sub
 
-    Private Sub C1ControlAux1OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub C1ControlAux1OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C1ControlAux1OnRadio.CheckedChanged
         Dim RetVal As Integer
         If isInitialised Then
             If C1ControlAux1OnRadio.Checked Then
@@ -444,7 +444,7 @@ Partial Public Class DeviceControlDialog
         End If
     End Sub
 
-    Private Sub C1ControlAux2OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub C1ControlAux2OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C1ControlAux2OffRadio.CheckedChanged
         Dim RetVal As Integer
         If isInitialised Then
             If C1ControlAux2OffRadio.Checked Then
@@ -463,7 +463,7 @@ Partial Public Class DeviceControlDialog
         End If
     End Sub
 
-    Private Sub C1ControlAux2AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub C1ControlAux2AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C1ControlAux2AutoRadio.CheckedChanged
         Dim RetVal As Integer
         If isInitialised Then
             If C1ControlAux2AutoRadio.Checked Then
@@ -481,7 +481,7 @@ Partial Public Class DeviceControlDialog
         End If
     End Sub
 
-    Private Sub C1ControlAux2OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub C1ControlAux2OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C1ControlAux2OnRadio.CheckedChanged
         Dim RetVal As Integer
         If isInitialised Then
             If C1ControlAux2OnRadio.Checked Then
@@ -503,7 +503,7 @@ Partial Public Class DeviceControlDialog
     ''' Same as the controller 1 handlers, but for controller 2, using ReturnedRegisters2 and
     ''' C2ControlErrLabel.
     ''' </summary>
-    Private Sub C2ControlAux1OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub C2ControlAux1OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2ControlAux1OffRadio.CheckedChanged
         Dim RetVal As Integer
         If isInitialised Then
             If C2ControlAux1OffRadio.Checked Then
@@ -521,7 +521,7 @@ Partial Public Class DeviceControlDialog
         End If
     End Sub
 
-    Private Sub C2ControlAux1AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub C2ControlAux1AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2ControlAux1AutoRadio.CheckedChanged
         Dim RetVal As Integer
         If isInitialised Then
             If C2ControlAux1AutoRadio.Checked Then
@@ -539,7 +539,7 @@ Partial Public Class DeviceControlDialog
         End If
     End Sub
 
-    Private Sub C2ControlAux1OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub C2ControlAux1OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2ControlAux1OnRadio.CheckedChanged
         Dim RetVal As Integer
         If isInitialised Then
             If C2ControlAux1OnRadio.Checked Then
@@ -557,7 +557,7 @@ Partial Public Class DeviceControlDialog
         End If
     End Sub
 
-    Private Sub C2ControlAux2OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub C2ControlAux2OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2ControlAux2OffRadio.CheckedChanged
         Dim RetVal As Integer
         If isInitialised Then
             If C2ControlAux2OffRadio.Checked Then
@@ -575,7 +575,7 @@ Partial Public Class DeviceControlDialog
         End If
     End Sub
 
-    Private Sub C2ControlAux2AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub C2ControlAux2AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2ControlAux2AutoRadio.CheckedChanged
         Dim RetVal As Integer
         If isInitialised Then
             If C2ControlAux2AutoRadio.Checked Then
@@ -593,7 +593,7 @@ Partial Public Class DeviceControlDialog
         End If
     End Sub
 
-    Private Sub C2ControlAux2OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub C2ControlAux2OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2ControlAux2OnRadio.CheckedChanged
         Dim RetVal As Integer
         If isInitialised Then
             If C2ControlAux2OnRadio.Checked Then
@@ -615,7 +615,7 @@ Partial Public Class DeviceControlDialog
     ''' Same as the controller 1 handlers, but for controller 3, using ReturnedRegisters3 and
     ''' C3ControlErrLabel.
     ''' </summary>
-    Private Sub C3ControlAux1OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub C3ControlAux1OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ControlAux1OffRadio.CheckedChanged
         Dim RetVal As Integer
         If isInitialised Then
             If C3ControlAux1OffRadio.Checked Then
@@ -633,7 +633,7 @@ Partial Public Class DeviceControlDialog
         End If
     End Sub
 
-    Private Sub C3ControlAux1AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub C3ControlAux1AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ControlAux1AutoRadio.CheckedChanged
         Dim RetVal As Integer
         If isInitialised Then
             If C3ControlAux1AutoRadio.Checked Then
@@ -651,7 +651,7 @@ Partial Public Class DeviceControlDialog
         End If
     End Sub
 
-    Private Sub C3ControlAux1OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub C3ControlAux1OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ControlAux1OnRadio.CheckedChanged
         Dim RetVal As Integer
         If isInitialised Then
             If C3ControlAux1OnRadio.Checked Then
@@ -669,7 +669,7 @@ Partial Public Class DeviceControlDialog
         End If
     End Sub
 
-    Private Sub C3ControlAux2OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub C3ControlAux2OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ControlAux2OffRadio.CheckedChanged
         Dim RetVal As Integer
         If isInitialised Then
             If C3ControlAux2OffRadio.Checked Then
@@ -687,7 +687,7 @@ Partial Public Class DeviceControlDialog
         End If
     End Sub
 
-    Private Sub C3ControlAux2AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub C3ControlAux2AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ControlAux2AutoRadio.CheckedChanged
         Dim RetVal As Integer
         If isInitialised Then
             If C3ControlAux2AutoRadio.Checked Then
@@ -705,7 +705,7 @@ Partial Public Class DeviceControlDialog
         End If
     End Sub
 
-    Private Sub C3ControlAux2OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub C3ControlAux2OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ControlAux2OnRadio.CheckedChanged
         Dim RetVal As Integer
         If isInitialised Then
             If C3ControlAux2OnRadio.Checked Then
