@@ -30,9 +30,10 @@ Partial Public Class TabedDatamain
 
         ' If the setting is not a literal IP address, it is treated as a host name and resolved.
         ' If resolution fails, the method exits before any connection attempt, so the wait cursor
-        ' and tooltip are never shown.
+        ' and tooltip are never shown. An empty setting is not looked up (that gives this
+        ' computer's address): it opens the settings form below.
         legCM = IsValidIPAddress(ClassicTabipAddress)
-        If Not legCM Then
+        If Not legCM And ClassicTabipAddress <> "" Then
             Dim nwi As String = DnsLookup(ClassicTabipAddress)
             legCM = IsValidIPAddress(nwi)
             If legCM Then
@@ -256,11 +257,11 @@ Partial Public Class TabedDatamain
         Cursor.Current = Cursors.Default
     End Sub
 
-    Private Sub GetClassicDataButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GetClassicDataButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetClassicDataButton2.Click
         GetClassicTabData()
     End Sub
 
-    Private Sub ClassicTabIpSetButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClassicTabIpSetButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClassicTabIpSetButton.Click
         ' The current connection is closed before the address can change. CModel is cleared
         ' because it belongs to the old connection.
         DisconnectClassic()
@@ -274,7 +275,7 @@ Partial Public Class TabedDatamain
         End If
     End Sub
 
-    Private Sub TabedDatamain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub TabedDatamain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' C1UpDateTime is in minutes and UpdateTime is in milliseconds, so 5 minutes gives 300000.
         ' The main timer restarts with a 5000 ms interval, undoing the stop made in Load.
         UpdateTime = CUInt(My.Settings.C1UpDateTime * 60000)
@@ -294,7 +295,7 @@ Partial Public Class TabedDatamain
         End Try
     End Sub
 
-    Private Sub TabedDatamain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TabedDatamain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Stops the main form's periodic update while this form is open. FormClosing starts it
         ' again.
         ProgramMain.UpdateTimer1.Enabled = False
@@ -333,7 +334,7 @@ Partial Public Class TabedDatamain
     End Sub
 
 
-    Private Sub Classic3DataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub Classic3DataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Classic3DataGridView.CellContentClick
         Dim masterfieldnumber, passval As Integer
         Dim warnresult As Object
         Dim rowvar As Short

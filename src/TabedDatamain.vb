@@ -493,10 +493,10 @@ Partial Public Class TabedDatamain
 
     ''' <summary>
     ''' Paints only the tab caption: the selected tab in bold blue and the others in black in the
-    ''' control's font. DrawItem is raised only when the TabControl's DrawMode is owner drawn. This
-    ''' method has no Handles clause, so it runs only when attached with AddHandler.
+    ''' control's font. DrawItem is raised only when the TabControl's DrawMode is owner drawn, as
+    ''' TabedDatamain_Load sets it.
     ''' </summary>
-    Private Sub MainTabControl1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs)
+    Private Sub MainTabControl1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles MainTabControl1.DrawItem
         Dim Tc As TabControl = CType(sender, TabControl)
         Dim g As Graphics = e.Graphics
         Dim TabFont As Font = Tc.Font
@@ -518,7 +518,7 @@ Partial Public Class TabedDatamain
     ''' <summary>
     ''' Same caption drawing as MainTabControl1_DrawItem, for whichever TabControl raises it.
     ''' </summary>
-    Private Sub ClassicFeildTabControl1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs)
+    Private Sub ClassicFeildTabControl1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles ClassicFeildTabControl1.DrawItem
         Dim Tc As TabControl = CType(sender, TabControl)
         Dim g As Graphics = e.Graphics
         Dim TabFont As Font = Tc.Font
@@ -536,7 +536,7 @@ Partial Public Class TabedDatamain
     ''' <summary>
     ''' Same caption drawing as MainTabControl1_DrawItem, for whichever TabControl raises it.
     ''' </summary>
-    Private Sub DataTabControl1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs)
+    Private Sub DataTabControl1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles AxsDataTabControl1.DrawItem
         Dim Tc As TabControl = CType(sender, TabControl)
         Dim g As Graphics = e.Graphics
         Dim TabFont As Font = Tc.Font
