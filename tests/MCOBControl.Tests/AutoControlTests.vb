@@ -1,0 +1,61 @@
+''' <summary>Issue 5: the auto control rules the main window's poll runs.</summary>
+Public Class AutoControlTests
+
+    ''' <summary>AUX 1 mode (0 Off, 1 Auto, 2 On) the Classic stand-in holds in register 4165.</summary>
+    Private Shared Function Aux1Mode(ByVal S As DeviceStandIn.ClassicStandIn) As Integer
+        Return (S.Reg(4164) And &HC0) >> 6
+    End Function
+
+    Private Shared Function ShowMainWithAux1Rule(ByVal S As DeviceStandIn.ClassicStandIn) As MCOBControl.ProgramMain
+        With MySettings.Default
+            .AddOutbackAXSCheckBox = False : .AddSecondClassic_Check = False : .AddThirdClassic_Check = False
+            .Classic1IP = "127.0.0.1" : .Classic1Port = S.Port : .Classic1Ser = S.Password : .C1ConTimeOut = 2000
+            .CL1WbJrInst = True : .AutoUseC1Aux1RadioCheck = True
+            .AutoAux1AmpsValueON = 20 : .AutoAux1AmpsValueOFF = 5 : .AutoAux1AmpsOFFTime = 0.02D
+            .AutoAux1OFFRadioCheck = True : .AutoAux1AutoRadioCheck = False
+        End With
+        Dim Main As MCOBControl.ProgramMain = MyProject.Forms.ProgramMain
+        Main.Show()
+        Main.UpdateTimer1.Stop()
+        Return Main
+    End Function
+
+    <Fact>
+    Public Sub ShuntAmpsTurnAux1OnAndAfterTheWaitOff()
+        Dim S As New DeviceStandIn.ClassicStandIn(0) : S.Start()
+        Ui.Run(Sub()
+                   Dim Main As MCOBControl.ProgramMain = ShowMainWithAux1Rule(S)
+                   S.SetReg(4369, 250)
+                   Main.Clasic1UpDate()
+                   Assert.Equal(2, Aux1Mode(S))
+                   S.SetReg(4369, 30)
+                   Main.Clasic1UpDate()
+                   Assert.True(Aux1Delay_TimerRuning)
+                   Assert.Equal(2, Aux1Mode(S))
+                   Assert.True(Ui.WaitUntil(Function() Aux1Mode(S) = 0, 5000))
+                   Assert.False(Main.CountDownTimer.Enabled)
+                   Main.Close()
+               End Sub)
+        S.Stop()
+    End Sub
+
+    <Fact>
+    Public Sub AmpsBackAboveOffValueStopTheWait()
+        Dim S As New DeviceStandIn.ClassicStandIn(0) : S.Start()
+        Ui.Run(Sub()
+                   Dim Main As MCOBControl.ProgramMain = ShowMainWithAux1Rule(S)
+                   S.SetReg(4164, &H81)
+                   S.SetReg(4369, 30)
+                   Main.Clasic1UpDate()
+                   Assert.True(Main.DelayAux1OffTimer.Enabled)
+                   S.SetReg(4369, 100)
+                   Main.Clasic1UpDate()
+                   Assert.False(Main.DelayAux1OffTimer.Enabled)
+                   Ui.WaitUntil(Function() False, 2000)
+                   Assert.Equal(2, Aux1Mode(S))
+                   Main.Close()
+               End Sub)
+        S.Stop()
+    End Sub
+
+End Class
