@@ -16,16 +16,61 @@ Module MainUpdateAxs
     Public OB_Control_Block As Integer
     Public ExceptionMessage As String = ""
 
+    ''' <summary>The one Modbus TCP connection to the hub, Nothing while closed.</summary>
+    Private AxsClient As TcpClient
+    Friend AxsMaster As ModbusIpMaster
+
+    ''' <summary>
+    ''' Opens the connection and checks for the "SunS" marker at PDU address 40000. Returns the
+    ''' number of blocks in the hub's block list, -1 when the connection fails and -2 when no
+    ''' marker answers there. An earlier connection is closed first, and a failed attempt leaves
+    ''' none open.
+    ''' </summary>
     Public Function ConnectOutbackAXS(ByVal Ip As String, ByVal Port As Integer) As Integer
-        Throw New NotImplementedException("issue 4")
+        DisconnectAXS()
+        Try
+            AxsClient = New TcpClient()
+            AxsClient.ReceiveTimeout = 5000
+            AxsClient.Connect(Ip, Port)
+            AxsMaster = ModbusIpMaster.CreateIp(AxsClient)
+        Catch ex As Exception
+            ExceptionMessageAXS = ex.Message
+            DisconnectAXS()
+            Return -1
+        End Try
+        Try
+            Dim Marker As UShort() = AxsMaster.ReadHoldingRegisters(40000, 2)
+            If Marker(0) = &H5375 And Marker(1) = &H6E53 Then
+                Return ReadBlockList()
+            End If
+        Catch ex As Exception
+            ExceptionMessageAXS = ex.Message
+        End Try
+        DisconnectAXS()
+        Return -2
     End Function
 
+    ''' <summary>
+    ''' Closes the connection if one is open. The connected flags are left to the callers.
+    ''' </summary>
     Public Sub DisconnectAXS()
-        Throw New NotImplementedException("issue 4")
+        If AxsMaster IsNot Nothing Then AxsMaster.Dispose()
+        If AxsClient IsNot Nothing Then AxsClient.Close()
+        AxsMaster = Nothing
+        AxsClient = Nothing
     End Sub
 
+    ''' <summary>
+    ''' Closes the connection and clears mainAXSconnected, so the next update connects again. A
+    ''' failure while closing only goes to ExceptionMessageAXS.
+    ''' </summary>
     Public Sub AXS_Disconnect()
-        Throw New NotImplementedException("issue 4")
+        Try
+            DisconnectAXS()
+        Catch ex As Exception
+            ExceptionMessageAXS = "Error Disconnect AXS " & ex.Message
+        End Try
+        mainAXSconnected = False
     End Sub
 
 End Module
