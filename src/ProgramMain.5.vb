@@ -55,7 +55,7 @@ Partial Public Class ProgramMain
             ' Only these return codes are handled as a reachable hub. Any other value leaves the
             ' readings untouched and only sets the message.
             If AXS_Connected = 0 Or AXS_Connected = 277 Or AXS_Connected = 312 Or AXS_Connected = 410 Then
-                If My.Settings.AddOutbackAXSFXCheck Or My.Settings.AddOutbackAXSFXCheck Then
+                If My.Settings.AddOutbackAXSFXCheck Or My.Settings.AddOutbackAXSGSCheck Then
                     Dim myObArray As Array
                     ' Each code reads the same block with a different field layout, so the same
                     ' reading sits at different indexes. Battery voltage is index 16 here, 25 for
@@ -230,6 +230,32 @@ Partial Public Class ProgramMain
         ToolTipConnect.Hide(OutbackGroupBox1)
         ToolTipConnect.ToolTipTitle = ""
         Cursor.Current = Cursors.Default
+    End Sub
+
+    ''' <summary>
+    ''' Clicking the hub's LED refreshes the OutBack group box at once, as the poll's AXS part in
+    ''' SkipIt does. The hub's message from before the click leaves the error label; the other
+    ''' units' messages of the last poll stay.
+    ''' </summary>
+    Private Sub ConectLedBoxOb_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConectLedBoxOb.Click
+        If My.Settings.AddOutbackAXSCheckBox = True Then
+            If ExceptionMessageOb <> "" Then
+                ExceptionMessageTextLabel.Text = ExceptionMessageTextLabel.Text.Replace(ExceptionMessageOb, "").Replace(vbCrLf & vbCrLf, vbCrLf).Trim(ControlChars.Cr, ControlChars.Lf)
+            End If
+            ConectLedBoxOb.Image = My.Resources.led_yellow
+            ExceptionMessageOb = ""
+            GetAXSData()
+            If ExceptionMessageOb = "" Then
+                ConectLedBoxOb.Image = My.Resources.led_blue
+            ElseIf ExceptionMessageTextLabel.Text = "" Then
+                ExceptionMessageTextLabel.Text = ExceptionMessageOb
+            Else
+                ExceptionMessageTextLabel.Text = ExceptionMessageTextLabel.Text & vbCrLf & ExceptionMessageOb
+            End If
+            ErrorPicture_Box1.Visible = ExceptionMessageTextLabel.Text <> ""
+        Else
+            ConectLedBoxOb.Image = My.Resources.led_none
+        End If
     End Sub
 
 
