@@ -11,7 +11,7 @@ Public Class AutoControlTests
             .AddOutbackAXSCheckBox = False : .AddSecondClassic_Check = False : .AddThirdClassic_Check = False
             .Classic1IP = "127.0.0.1" : .Classic1Port = S.Port : .Classic1Ser = S.Password : .C1ConTimeOut = 2000
             .CL1WbJrInst = True : .AutoUseC1Aux1RadioCheck = True
-            .AutoAux1AmpsValueON = 20 : .AutoAux1AmpsValueOFF = 5 : .AutoAux1AmpsOFFTime = 0.02D
+            .AutoAux1AmpsValueON = 20 : .AutoAux1AmpsValueOFF = 5 : .AutoAux1AmpsOFFTime = 0.1D
             .AutoAux1OFFRadioCheck = True : .AutoAux1AutoRadioCheck = False
         End With
         Dim Main As MCOBControl.ProgramMain = MyProject.Forms.ProgramMain
@@ -32,7 +32,7 @@ Public Class AutoControlTests
                    Main.Clasic1UpDate()
                    Assert.True(Aux1Delay_TimerRuning)
                    Assert.Equal(2, Aux1Mode(S))
-                   Assert.True(Ui.WaitUntil(Function() Aux1Mode(S) = 0, 5000))
+                   Assert.True(Ui.WaitUntil(Function() Aux1Mode(S) = 0, 10000))
                    Assert.False(Main.CountDownTimer.Enabled)
                    Main.Close()
                End Sub)

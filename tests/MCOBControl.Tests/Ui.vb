@@ -17,6 +17,8 @@ Public Module Ui
 
     Public Sub Run(ByVal Action As Action)
         If Invoker Is Nothing Then
+            ' A run starts from the default settings, whatever an earlier run saved.
+            MySettings.Default.Reset()
             Dim Thread As New Thread(AddressOf PumpMessages) With {.IsBackground = True}
             Thread.SetApartmentState(ApartmentState.STA)
             Thread.Start()
