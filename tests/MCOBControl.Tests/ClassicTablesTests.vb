@@ -24,7 +24,7 @@ Public Class ClassicTablesTests
     End Sub
 
     ''' <summary>Calls a control's protected On... method, as the control does for the user's action.</summary>
-    Private Shared Sub Raise(ByVal Target As Control, ByVal Method As String, ByVal Args As EventArgs)
+    Friend Shared Sub Raise(ByVal Target As Control, ByVal Method As String, ByVal Args As EventArgs)
         Target.GetType().GetMethod(Method, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).Invoke(Target, {Args})
     End Sub
 
