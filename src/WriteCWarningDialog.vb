@@ -2,16 +2,13 @@
 ''' Warns before a write to the Classic: OK goes on, Cancel stops the write.
 ''' </summary>
 Public Class WriteCWarningDialog
-    Inherits System.Windows.Forms.Form
+    Inherits MyDialogBoxForm
 
-    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        Me.DialogResult = System.Windows.Forms.DialogResult.OK
-        Me.Close()
-    End Sub
-
-    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
-        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.Close()
+    Public Sub New()
+        MyBase.New()
+        Me.Text = "Write To Classic"
+        MyDialogBoxMsg = "Warning: This Writes A New Value Into The Classic." & vbCrLf & "A Wrong Value Can Stop Charging Or Harm The Batteries." & vbCrLf & vbCrLf & "Go On With The Write?"
+        MyDialogBoxType = 3
     End Sub
 
 End Class

@@ -65,7 +65,7 @@ Public Class ClassicTablesTests
         WithWindow("127.0.0.1", Sub(T, S)
                                     Dim Seen As New List(Of String)
                                     Ui.OnDialog = Sub(F)
-                                                      Seen.Add(F.Name)
+                                                      Seen.Add(F.GetType().Name)
                                                       If TypeOf F Is WriteCDataDialog Then
                                                           DirectCast(F, WriteCDataDialog).NewValueTextBox.Text = "14.6"
                                                           DirectCast(F, WriteCDataDialog).OK_Button.PerformClick()
