@@ -7,16 +7,12 @@ Public Class AutoControlTests
     End Function
 
     Private Shared Function ShowMainWithAux1Rule(ByVal S As DeviceStandIn.ClassicStandIn) As MCOBControl.ProgramMain
+        Dim Main As MCOBControl.ProgramMain = ClassicPollTests.ShowMain(S.Port, 0, 0)
         With MySettings.Default
-            .AddOutbackAXSCheckBox = False : .AddSecondClassic_Check = False : .AddThirdClassic_Check = False
-            .Classic1IP = "127.0.0.1" : .Classic1Port = S.Port : .Classic1Ser = S.Password : .C1ConTimeOut = 2000
-            .CL1WbJrInst = True : .AutoUseC1Aux1RadioCheck = True
+            .Classic1Ser = S.Password : .AutoUseC1Aux1RadioCheck = True
             .AutoAux1AmpsValueON = 20 : .AutoAux1AmpsValueOFF = 5 : .AutoAux1AmpsOFFTime = 0.1D
             .AutoAux1OFFRadioCheck = True : .AutoAux1AutoRadioCheck = False
         End With
-        Dim Main As MCOBControl.ProgramMain = MyProject.Forms.ProgramMain
-        Main.Show()
-        Main.UpdateTimer1.Stop()
         Return Main
     End Function
 

@@ -3,7 +3,7 @@
 Public Class ClassicPollTests
 
     ''' <summary>Shows the main window with Classic N on PortN (0 = not enabled), WbJr on, no AXS.</summary>
-    Private Shared Function ShowMain(ByVal Port1 As Integer, ByVal Port2 As Integer, ByVal Port3 As Integer) As MCOBControl.ProgramMain
+    Friend Shared Function ShowMain(ByVal Port1 As Integer, ByVal Port2 As Integer, ByVal Port3 As Integer) As MCOBControl.ProgramMain
         With MySettings.Default
             .AddOutbackAXSCheckBox = False
             .AutoUseC1Aux1RadioCheck = False
