@@ -1,4 +1,5 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: Ui.DefaultSettings>
 
 ''' <summary>
 ''' Runs test code on one thread that owns every form and pumps its messages, as the program's
@@ -17,8 +18,6 @@ Public Module Ui
 
     Public Sub Run(ByVal Action As Action)
         If Invoker Is Nothing Then
-            ' A run starts from the default settings, whatever an earlier run saved.
-            MySettings.Default.Reset()
             Dim Thread As New Thread(AddressOf PumpMessages) With {.IsBackground = True}
             Thread.SetApartmentState(ApartmentState.STA)
             Thread.Start()
@@ -45,6 +44,14 @@ Public Module Ui
         End While
         Return True
     End Function
+
+    ''' <summary>Each test starts from the default settings, whatever an earlier test or run saved.</summary>
+    Public Class DefaultSettingsAttribute
+        Inherits Xunit.Sdk.BeforeAfterTestAttribute
+        Public Overrides Sub Before(ByVal methodUnderTest As Reflection.MethodInfo)
+            MySettings.Default.Reset()
+        End Sub
+    End Class
 
     Private Sub PumpMessages()
         Invoker = New Control()
