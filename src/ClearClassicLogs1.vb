@@ -5,14 +5,21 @@
 ''' </summary>
 Public Class ClearClassicLogs1
     Inherits System.Windows.Forms.Form
-    Public CCL_Name As String
     Public CCL_Ip As String
     Public CCL_Port As Integer
     Public CCL_PW As Integer
+    Private ClassicName As String
 
-    Private Sub ClearClassicLogs1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.Text = "Clear Logs,  " & CCL_Name
-    End Sub
+    ''' <summary>The name of the Classic the next clear goes to, shown in the title.</summary>
+    Public Property CCL_Name As String
+        Get
+            Return ClassicName
+        End Get
+        Set(ByVal value As String)
+            ClassicName = value
+            Me.Text = "Clear Logs,  " & value
+        End Set
+    End Property
 
     Private Sub ClearLogsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearLogsButton.Click
         Dim LogCode As Integer = 1

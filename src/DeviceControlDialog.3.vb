@@ -346,8 +346,16 @@ Partial Public Class DeviceControlDialog
                 DisconnectClassic()
                 Return -1
             End If
-            ' Update radio buttons
+            ' Keep the value the Classic now holds, so the next change starts from it, and show it
+            ' with the handlers held off, so the refresh writes nothing.
+            Select Case ClassicId
+                Case 1 : ReturnedRegisters1(63) = ReturnValue
+                Case 2 : ReturnedRegisters2(63) = ReturnValue
+                Case 3 : ReturnedRegisters3(63) = ReturnValue
+            End Select
+            isInitialised = False
             UpdateAux12RadioButtons(ClassicId, ReturnValue And &HFFFF)
+            isInitialised = True
 
             DisconnectClassic()
 
@@ -400,8 +408,8 @@ Partial Public Class DeviceControlDialog
                     UpdateAux12RadioButtons(1, ReturnedRegisters1(63) And &HFFFF)
                     isInitialised = True
                 Else
-                    ' ReturnedRegisters1(63) is not changed on success. A later change from this
-                    ' dialog starts again from the held value.
+                    ' On success ReturnedRegisters1(63) holds the value the Classic read back, so
+                    ' a later change from this dialog starts from it.
                     C1ControlErrLabel.Text = "Successfully Changed Value"
                 End If
             End If

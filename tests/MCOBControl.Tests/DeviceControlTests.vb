@@ -42,10 +42,16 @@ Public Class DeviceControlTests
     End Sub
 
     <Fact>
-    Public Sub ChoosingAutoOrOffWritesTheClassic()
+    Public Sub ChangesInOneOpeningKeepEachOtherAndOnAsksOnce()
         WithDialog(&H41, Sub(D, S1, S2)
                              D.C1ControlAux1OffRadio.Checked = True
                              Assert.Equal(&H1, CInt(S1.Reg(4164)))
+                             D.C1ControlAux2AutoRadio.Checked = True
+                             Assert.Equal(&H4001, CInt(S1.Reg(4164)))
+                             Dim Asked As Integer = Ui.Messages.Count
+                             D.C1ControlAux1OnRadio.Checked = True
+                             Assert.Equal(Asked + 1, Ui.Messages.Count)
+                             Assert.Equal(&H4081, CInt(S1.Reg(4164)))
                              Assert.Equal("Successfully Changed Value", D.C1ControlErrLabel.Text)
                              D.C2ControlAux2AutoRadio.Checked = True
                              Assert.Equal(&H4041, CInt(S2.Reg(4164)))
@@ -56,11 +62,12 @@ Public Class DeviceControlTests
     <Fact>
     Public Sub ChoosingOnAsksAndCancelChangesNothing()
         WithDialog(&H41, Sub(D, S1, S2)
+                             D.C1ControlAux1OffRadio.Checked = True
                              Ui.DialogAnswer = DialogResult.Cancel
                              D.C1ControlAux1OnRadio.Checked = True
                              Assert.StartsWith("Are You Shure", Ui.Messages.Last())
-                             Assert.Equal(&H41, CInt(S1.Reg(4164)))
-                             Assert.True(D.C1ControlAux1AutoRadio.Checked And Not D.C1ControlAux1OnRadio.Checked)
+                             Assert.Equal(&H1, CInt(S1.Reg(4164)))
+                             Assert.True(D.C1ControlAux1OffRadio.Checked And Not D.C1ControlAux1OnRadio.Checked)
                          End Sub)
     End Sub
 
@@ -82,6 +89,9 @@ Public Class DeviceControlTests
                              D.C1ClearLog4354Button.PerformClick()
                              Dim Logs As ClearClassicLogs1 = MyProject.Forms.ClearClassicLogs1
                              Assert.Contains(MySettings.Default.Classic1Name, Logs.Text)
+                             D.C2ClearLog4354Button.PerformClick()
+                             Assert.Contains(MySettings.Default.Classic2Name, Logs.Text)
+                             D.C1ClearLog4354Button.PerformClick()
                              Logs.LifetimeRadio.Checked = True
                              Logs.ClearLogsButton.PerformClick()
                              Logs.Close()
