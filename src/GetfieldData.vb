@@ -218,12 +218,12 @@ Module GetfieldData
 
     ''' <summary>
     ''' Reads the block list into aryBlockDatafields and BlocksFound, and shows it in the Device
-    ''' Block List grid of TabedDatamain. Without an open connection it first connects to
-    ''' axsipAddress:axstcpPort (the data tables window's hub) and sets IsAsxConnected; when that
-    ''' fails it throws.
+    ''' Block List grid of TabedDatamain. Unless the open connection is its own, it first connects
+    ''' to axsipAddress:axstcpPort (the data tables window's hub) and sets IsAsxConnected; when
+    ''' that fails it throws.
     ''' </summary>
     Public Sub GetAxsBlocks()
-        If AxsMaster Is Nothing Then
+        If AxsMaster Is Nothing Or Not IsAsxConnected Then
             IsAsxConnected = ConnectOutbackAXS(axsipAddress, axstcpPort) >= 1
             If Not IsAsxConnected Then Throw New System.IO.IOException("Outback AXS Not Found At " & axsipAddress & ":" & axstcpPort)
         End If
@@ -309,7 +309,7 @@ Public Class UpdateAxsDataClass
         End If
         Try
             Dim Code As Integer = 0
-            GetAxsBlocks()
+            BlocksFound = ReadBlockList()
             FirstInverter_Data_BlockNum = 0
             OB_Control_Block = 0
             For Index As Integer = 0 To BlocksFound - 1

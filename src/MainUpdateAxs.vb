@@ -23,11 +23,13 @@ Module MainUpdateAxs
     ''' <summary>
     ''' Opens the connection and checks for the "SunS" marker at PDU address 40000. Returns the
     ''' number of blocks in the hub's block list, -1 when the connection fails and -2 when no
-    ''' marker answers there. An earlier connection is closed first, and a failed attempt leaves
+    ''' marker answers there. An earlier connection is closed first, with both its flags (the main
+    ''' window's mainAXSconnected, the data tables' IsAsxConnected), and a failed attempt leaves
     ''' none open.
     ''' </summary>
     Public Function ConnectOutbackAXS(ByVal Ip As String, ByVal Port As Integer) As Integer
         DisconnectAXS()
+        mainAXSconnected = False : IsAsxConnected = False
         Try
             AxsClient = New TcpClient()
             AxsClient.ReceiveTimeout = 5000

@@ -38,4 +38,34 @@ Public Class AxsTablesTests
         End Try
     End Sub
 
+    ''' <summary>Issue 12: the AXS tab reads its own hub, though the main window's connection is open.</summary>
+    <Fact>
+    Public Sub TablesReadTheirOwnHubAndTheMainWindowItsOwnAfterClosing()
+        Dim Fx As New DeviceStandIn.AxsStandIn(0, "fx"), Split As New DeviceStandIn.AxsStandIn(0, "split")
+        Fx.Start() : Split.Start()
+        MySettings.Default.OutbackAXSIPT = "127.0.0.1" : MySettings.Default.OutbackAXSPort = Fx.Port
+        MySettings.Default.AddOutbackAXSCheckBox = True : MySettings.Default.AddOutbackAXSFXCheck = True
+        MySettings.Default.AxsSettingsIPAddress = "127.0.0.1" : MySettings.Default.AxsSettingsPort = Split.Port
+        Try
+            Ui.Run(Sub()
+                       Dim Main As ProgramMain = MyProject.Forms.ProgramMain
+                       Main.Show()
+                       Main.UpdateTimer1.Stop()
+                       Main.GetAXSData()
+                       Dim T As TabedDatamain = MyProject.Forms.TabedDatamain
+                       T.Show()
+                       T.MainTabControl1.SelectedTab = T.OutbackMainTabPage2
+                       T.ButtonGetAxsBlockInfo.PerformClick()
+                       Assert.Equal("Split Phase Inverter", CStr(T.DevBlockTableDataGridView.Rows(2).Cells(2).Value))
+                       T.Close()
+                       Main.GetAXSData()
+                       Assert.Equal("26.2 V", Main.ObBatVData.Text)
+                       Main.Close()
+                   End Sub)
+        Finally
+            MCOBControl.AXS_Disconnect()
+            Fx.Stop() : Split.Stop()
+        End Try
+    End Sub
+
 End Class
