@@ -106,8 +106,6 @@ Public Class AxsTests
 
     <Fact>
     Public Sub DeviceControlShowsAndWritesTheHubModes()
-        ' The dialog binds the auto rules' settings to bounded number boxes: start from defaults.
-        MySettings.Default.Reset()
         OnHub("fx", Sub(S, Main)
                         MCOBControl.axsipAddress = "127.0.0.1"
                         Dim Dialog As MCOBControl.DeviceControlDialog = MyProject.Forms.DeviceControlDialog

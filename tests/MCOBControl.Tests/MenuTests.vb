@@ -44,7 +44,6 @@ Public Class MenuTests
         Ui.Run(Sub()
                    Dim Timer As System.Windows.Forms.Timer = MyProject.Forms.ProgramMain.UpdateTimer1
                    Timer.Stop()
-                   MySettings.Default.Reset()
                    MySettings.Default.C1UpDateTime = 2
                    ' Classic1Name as a setting never saved before, which Mono would save empty.
                    MySettings.Default.PropertyValues.Remove("Classic1Name")
@@ -59,7 +58,6 @@ Public Class MenuTests
                    MySettings.Default.Reload()
                    Assert.Equal("localhost", MySettings.Default.Classic1IP)
                    Assert.Equal("Classic 1", MySettings.Default.Classic1Name)
-                   MySettings.Default.Reset()
                End Sub)
     End Sub
 
