@@ -386,7 +386,7 @@ Partial Public Class ProgramMain
             Me.C3Data2.Visible = False
             Me.C3L2.Visible = False
         End If
-        If My.Settings.Cl2Show_A_out_Check = True Then
+        If My.Settings.Cl3Show_A_out_Check = True Then
             Me.C3Data3.Visible = True
             Me.C3L3.Visible = True
         Else
@@ -400,7 +400,7 @@ Partial Public Class ProgramMain
             Me.C3Data4.Visible = False
             Me.C3L4.Visible = False
         End If
-        If My.Settings.CL2AmpHours_Day_Check = True Then
+        If My.Settings.CL3AmpHours_Day_Check = True Then
             Me.C3Data5.Visible = True
             Me.C3L5.Visible = True
         Else

@@ -379,6 +379,16 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("True")> _
+        Public Property CL3AmpHours_Day_Check() As Boolean
+            Get
+                Return CType(Me("CL3AmpHours_Day_Check"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("CL3AmpHours_Day_Check") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("True")> _
         Public Property CL3Charge_Status_Check() As Boolean
             Get
                 Return CType(Me("CL3Charge_Status_Check"), Boolean)
@@ -445,6 +455,16 @@ Namespace My
             End Get
             Set(ByVal value As Boolean)
                 Me("CL3_TempBat_Checked") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("True")> _
+        Public Property Cl3Show_A_out_Check() As Boolean
+            Get
+                Return CType(Me("Cl3Show_A_out_Check"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("Cl3Show_A_out_Check") = value
             End Set
         End Property
 

@@ -41,7 +41,10 @@ Public Class ClassicPollTests
     Public Sub PollShowsClassic2And3AndTheTotal()
         Dim S As New DeviceStandIn.ClassicStandIn(0) : S.Start()
         Ui.Run(Sub()
+                   MySettings.Default.Cl2Show_A_out_Check = False
+                   MySettings.Default.CL2AmpHours_Day_Check = False
                    Dim Main As MCOBControl.ProgramMain = ShowMain(S.Port, S.Port, S.Port)
+                   Assert.True(Main.C3Data3.Visible And Main.C3Data5.Visible And Not Main.C2Data3.Visible)
                    Main.Clasic1UpDate()
                    Assert.Equal("", Main.ExceptionMessageTextLabel.Text)
                    Assert.Equal("52.3 V", Main.C2DatBatVolt.Text)
