@@ -89,6 +89,8 @@ Module GlobalDeviceControl
             My.Forms.MyDialogBoxForm.MyDialogBoxMsg = " Error: Write Unlock  " & vbCr & ErrorText & ex.Message
             My.Forms.MyDialogBoxForm.MyDialogBoxType = 3
             Dim Answer As DialogResult = My.Forms.MyDialogBoxForm.ShowDialog()
+            DisconnectClassic()
+            Return -1
         End Try
         Return 1
     End Function

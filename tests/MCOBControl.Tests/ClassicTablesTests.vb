@@ -130,4 +130,16 @@ Public Class ClassicTablesTests
         Device.Stop()
     End Sub
 
+    <Fact>
+    Public Sub PasswordThatIsNoNumberIsRefused()
+        Dim S As New DeviceStandIn.ClassicStandIn(0)
+        S.Start()
+        Ui.Run(Sub()
+                   Assert.Equal(1, ConnectClassicDll("127.0.0.1", S.Port))
+                   Assert.Equal(-1, SetWritePasWrdClassic("abc"))
+                   Assert.StartsWith(" Error: Write Unlock", Ui.Messages.Last())
+               End Sub)
+        S.Stop()
+    End Sub
+
 End Class
