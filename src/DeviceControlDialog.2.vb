@@ -84,6 +84,7 @@ Partial Public Class DeviceControlDialog
                     MyDialogBoxForm.MyDialogBoxMsg = "Requested Remote Device Address " & axsipAddress & ":" & axstcpPort & "  Dns lookup Failed,  Check Settings, Ip Address " & Chr(13) & DnsErrorText
                     MyDialogBoxForm.MyDialogBoxType = 3
                     Dim Result = MyDialogBoxForm.ShowDialog()
+                    isInitialised = True
                     Exit Sub
                 End If
             End If
@@ -92,8 +93,8 @@ Partial Public Class DeviceControlDialog
                 Try
                     Dim bf As Integer = ConnectOutbackAXS(AXS_Ip, AXS_Port)
                     ' A return of 1 or more is the block count. The message lists -1 and -2, and 0
-                    ' also counts as a failure. Each failure path leaves before isInitialised is
-                    ' set.
+                    ' also counts as a failure. Each failure path sets isInitialised, so the Classic
+                    ' controls still answer, and leaves.
                     If bf >= 1 Then  'Device connected and ready
                         mainAXSconnected = True
                         BlocksFound = bf
@@ -104,6 +105,7 @@ Partial Public Class DeviceControlDialog
                        " Please Check Settings and or Try Again"
                         MyDialogBoxForm.MyDialogBoxType = 3
                         Dim Result = MyDialogBoxForm.ShowDialog()
+                        isInitialised = True
                         Exit Sub
                     End If
 
@@ -111,6 +113,7 @@ Partial Public Class DeviceControlDialog
                     MyDialogBoxForm.MyDialogBoxMsg = "conection Error MainUpdate, ErrorCode: " & Ex.Message
                     MyDialogBoxForm.MyDialogBoxType = 3
                     Dim Result = MyDialogBoxForm.ShowDialog()
+                    isInitialised = True
                     Exit Sub
                 End Try
             End If
@@ -128,8 +131,8 @@ Partial Public Class DeviceControlDialog
 
     Private Sub UpDateFormDisplay()
         ' Cleared while the radios are set from device data, so the CheckedChanged handlers do not
-        ' treat these programmatic changes as operator changes. Set again only at the end of a
-        ' successful refresh.
+        ' treat these programmatic changes as operator changes. Set again when the refresh ends,
+        ' also after a read error, which leaves the radios as they were.
         isInitialised = False
 
         Dim BlockArray As System.Array
@@ -217,6 +220,7 @@ Partial Public Class DeviceControlDialog
             MyDialogBoxForm.MyDialogBoxMsg = "Update Data Error Occurred, FX Inverter Not Found" & vbCr & "Error isFX: " & err
             MyDialogBoxForm.MyDialogBoxType = 3
             Dim Resut = MyDialogBoxForm.ShowDialog()
+            isInitialised = True
             Exit Sub
         End If
 

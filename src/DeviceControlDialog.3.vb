@@ -286,7 +286,7 @@ Partial Public Class DeviceControlDialog
             ' while the later failure paths do disconnect.
             ReturnValue = ConnectClassicDll(ClassicIpAddr, ClassicPort)
             If ReturnValue = -1 Then
-                ToolTipConnect.Hide(Me.ObControlGroupBox)
+                ToolTipConnect.Hide(Me.C1ControlGroupBox)
                 ToolTipConnect.ToolTipTitle = ""
                 Cursor.Current = Cursors.Default
 
@@ -303,7 +303,7 @@ Partial Public Class DeviceControlDialog
             ' Now lets set the password
             ReturnValue = SetWritePasWrdClassic(ClassicPasswrd)
             If ReturnValue = -1 Then
-                ToolTipConnect.Hide(Me.ObControlGroupBox)
+                ToolTipConnect.Hide(Me.C1ControlGroupBox)
                 ToolTipConnect.ToolTipTitle = ""
                 Cursor.Current = Cursors.Default
                 DisconnectClassic()
@@ -323,7 +323,7 @@ Partial Public Class DeviceControlDialog
             ' "4741".
             ReturnValue = writeC16StringRegister(U_RegisterValue, CStr(WriteInputValue))
             If ReturnValue = -1 Then
-                ToolTipConnect.Hide(Me.ObControlGroupBox)
+                ToolTipConnect.Hide(Me.C1ControlGroupBox)
                 ToolTipConnect.ToolTipTitle = ""
                 Cursor.Current = Cursors.Default
                 ' The library's error text is read before DisconnectClassic further down, and then
@@ -359,14 +359,14 @@ Partial Public Class DeviceControlDialog
 
             DisconnectClassic()
 
-            ToolTipConnect.Hide(Me.ObControlGroupBox)
+            ToolTipConnect.Hide(Me.C1ControlGroupBox)
             ToolTipConnect.ToolTipTitle = ""
             Cursor.Current = Cursors.Default
             Return 1
 
         Catch ex As Exception
             ClassicDllErrorText = (" Error: Program Exception, " & Chr(13)) & ex.Message
-            ToolTipConnect.Hide(Me.ObControlGroupBox)
+            ToolTipConnect.Hide(Me.C1ControlGroupBox)
             ToolTipConnect.ToolTipTitle = ""
             Cursor.Current = Cursors.Default
 

@@ -122,6 +122,33 @@ Public Class AxsTests
     End Sub
 
     <Fact>
+    Public Sub ClassicAuxStillWritesAfterTheHubFailsARefreshOrTheOpening()
+        Dim C As New DeviceStandIn.ClassicStandIn(0)
+        C.Start()
+        OnHub("fx", Sub(S, Main)
+                        MCOBControl.axsipAddress = "127.0.0.1"
+                        MySettings.Default.Classic1IP = "127.0.0.1" : MySettings.Default.Classic1Port = C.Port
+                        ReturnedRegisters1(63) = C.Reg(4164)
+                        Dim Dialog As MCOBControl.DeviceControlDialog = MyProject.Forms.DeviceControlDialog
+                        Dialog.Show()
+                        S.Registers.Clear()
+                        Raise(Dialog.ObControlGroupBox, "OnDoubleClick")
+                        Assert.StartsWith("Update Data Error", Ui.Messages.Last())
+                        Dialog.C1ControlAux1OffRadio.Checked = True
+                        Assert.Equal(&H1, CInt(C.Reg(4164)))
+                        Dialog.Close()
+                        Dialog = MyProject.Forms.DeviceControlDialog
+                        Dialog.Show()
+                        Assert.StartsWith("Failed To Connect", Ui.Messages.Last())
+                        Dialog.C1ControlAux1AutoRadio.Checked = True
+                        Assert.Equal(&H41, CInt(C.Reg(4164)))
+                        Dialog.Close()
+                        Main.UpdateTimer1.Stop()
+                    End Sub)
+        C.Stop()
+    End Sub
+
+    <Fact>
     Public Sub DataTablesListTheBlocksAndReadTheSelectedOne()
         Dim S As New DeviceStandIn.AxsStandIn(0, "fx")
         S.Start()
