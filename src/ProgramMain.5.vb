@@ -42,6 +42,7 @@ Partial Public Class ProgramMain
             Try
                 AXS_Connected = UpdateAxsDataClass.UpdateAllAxsData()
             Catch ex As Exception
+                AXS_Connected = -1
                 AXS_Disconnect()
                 MyDialogBoxForm.MyDialogBoxMsg = "Error occurred, ErrorCode: " & ex.Message
                 MyDialogBoxForm.MyDialogBoxType = 3
