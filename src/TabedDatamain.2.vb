@@ -249,8 +249,9 @@ Partial Public Class TabedDatamain
             End If
         Catch ex As Exception
             ' The cursor is reset here as well, so it does not stay as the wait cursor after an
-            ' error.
+            ' error, and the connection a failed read leaves open is closed.
             Cursor.Current = Cursors.Default
+            DisconnectClassic()
             AxsErrorLabel1.Text = "Error occurred, ErrorCode: " & ex.Message
         End Try
         '**** end of get classic data

@@ -54,7 +54,7 @@ Partial Public Class TabedDatamain
                 ' nothing else is checked here.
                 casenum = GetFieldDataClass.GetfieldData(rowindex, startadd, Block)
 
-                ' The tab is switched to index 1 here and set back at the end of the method.
+                ' The tab is switched to index 1 here and set back at the end of this branch.
                 ' Inside this branch rowindex has already been lowered by one, so the final
                 ' rowindex + 1 is the tab that was selected on entry.
                 AxsDataTabControl1.SelectedIndex = 1
@@ -82,10 +82,10 @@ Partial Public Class TabedDatamain
                     Dim dialogAnswer As DialogResult = MyDialogBoxForm.ShowDialog
 
                 End If
+                ' After the decrement above, this returns to the tab the user was on. For example,
+                ' tab 4 reads block 3 and ends on tab 4 again.
+                AxsDataTabControl1.SelectedIndex = rowindex + 1
             End If
-            ' After the decrement above, this returns to the tab the user was on. For example, tab
-            ' 4 reads block 3 and ends on tab 4 again.
-            AxsDataTabControl1.SelectedIndex = rowindex + 1
 
         Catch ex As Exception
             Cursor.Current = Cursors.Default
@@ -500,19 +500,20 @@ Partial Public Class TabedDatamain
         Dim Tc As TabControl = CType(sender, TabControl)
         Dim g As Graphics = e.Graphics
         Dim TabFont As Font = Tc.Font
-        Dim BackBrush As Brush = New SolidBrush(Color.Black)
+        Dim BackBrush As Brush = Brushes.Black
         Dim TabBounds As RectangleF = CType(Tc.GetTabRect(e.Index), RectangleF)
 
         ' The selected tab is compared on every draw, so a change of selection only shows once the
         ' tabs are redrawn.
         If Tc.SelectedIndex = e.Index Then
             TabFont = New Font(TabFont, FontStyle.Bold)
-            BackBrush = New SolidBrush(Color.Blue)
+            BackBrush = Brushes.Blue
 
         End If
         ' The caption is drawn inside the rectangle from GetTabRect, so long text wraps or is
         ' clipped to the tab's area.
         g.DrawString(Tc.TabPages(e.Index).Text, TabFont, BackBrush, TabBounds)
+        If TabFont IsNot Tc.Font Then TabFont.Dispose()
     End Sub
 
     ''' <summary>
@@ -522,15 +523,16 @@ Partial Public Class TabedDatamain
         Dim Tc As TabControl = CType(sender, TabControl)
         Dim g As Graphics = e.Graphics
         Dim TabFont As Font = Tc.Font
-        Dim BackBrush As Brush = New SolidBrush(Color.Black)
+        Dim BackBrush As Brush = Brushes.Black
         Dim TabBounds As RectangleF = CType(Tc.GetTabRect(e.Index), RectangleF)
 
         If Tc.SelectedIndex = e.Index Then
             TabFont = New Font(TabFont, FontStyle.Bold)
-            BackBrush = New SolidBrush(Color.Blue)
+            BackBrush = Brushes.Blue
 
         End If
         g.DrawString(Tc.TabPages(e.Index).Text, TabFont, BackBrush, TabBounds)
+        If TabFont IsNot Tc.Font Then TabFont.Dispose()
     End Sub
 
     ''' <summary>
@@ -540,15 +542,16 @@ Partial Public Class TabedDatamain
         Dim Tc As TabControl = CType(sender, TabControl)
         Dim g As Graphics = e.Graphics
         Dim TabFont As Font = Tc.Font
-        Dim BackBrush As Brush = New SolidBrush(Color.Black)
+        Dim BackBrush As Brush = Brushes.Black
         Dim TabBounds As RectangleF = CType(Tc.GetTabRect(e.Index), RectangleF)
 
         If Tc.SelectedIndex = e.Index Then
             TabFont = New Font(TabFont, FontStyle.Bold)
-            BackBrush = New SolidBrush(Color.Blue)
+            BackBrush = Brushes.Blue
 
         End If
         g.DrawString(Tc.TabPages(e.Index).Text, TabFont, BackBrush, TabBounds)
+        If TabFont IsNot Tc.Font Then TabFont.Dispose()
     End Sub
 
 End Class
