@@ -1,4 +1,4 @@
-''' <summary>Issue 5: the auto control rules the main window's poll runs.</summary>
+''' <summary>The auto control rules the main window's poll runs.</summary>
 Public Class AutoControlTests
 
     ''' <summary>AUX 1 mode (0 Off, 1 Auto, 2 On) the Classic stand-in holds in register 4165.</summary>

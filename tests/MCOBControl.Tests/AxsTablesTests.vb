@@ -1,4 +1,4 @@
-''' <summary>Issue 8: the hub side of the data tables window (TabedDatamain).</summary>
+''' <summary>The hub side of the data tables window (TabedDatamain).</summary>
 Public Class AxsTablesTests
 
     ''' <summary>Clicks the write button of a block grid's row.</summary>
@@ -38,7 +38,7 @@ Public Class AxsTablesTests
         End Try
     End Sub
 
-    ''' <summary>Issue 12: the AXS tab reads its own hub, though the main window's connection is open.</summary>
+    ''' <summary>The AXS tab reads its own hub, though the main window's connection is open.</summary>
     <Fact>
     Public Sub TablesReadTheirOwnHubAndTheMainWindowItsOwnAfterClosing()
         Dim Fx As New DeviceStandIn.AxsStandIn(0, "fx"), Split As New DeviceStandIn.AxsStandIn(0, "split")

@@ -1,4 +1,4 @@
-''' <summary>Issue 4: the main window reads the inverter hub and shows the Outback panel.</summary>
+''' <summary>The main window reads the inverter hub and shows the Outback panel.</summary>
 Public Class AxsTests
 
     ''' <summary>

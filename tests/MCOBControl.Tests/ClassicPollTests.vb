@@ -1,5 +1,5 @@
 
-''' <summary>Issue 3: the main window's poll reads the Classics (GetClassic1Data/2/3).</summary>
+''' <summary>The main window's poll reads the Classics (GetClassic1Data/2/3).</summary>
 Public Class ClassicPollTests
 
     ''' <summary>Shows the main window with Classic N on PortN (0 = not enabled), WbJr on, no AXS.</summary>

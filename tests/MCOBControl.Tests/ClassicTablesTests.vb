@@ -1,4 +1,4 @@
-''' <summary>Issue 8: the Classic side of the data tables window (TabedDatamain).</summary>
+''' <summary>The Classic side of the data tables window (TabedDatamain).</summary>
 Public Class ClassicTablesTests
 
     ''' <summary>Starts a Classic stand-in, points the window's address at it and opens the window.</summary>

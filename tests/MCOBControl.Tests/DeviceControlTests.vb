@@ -1,4 +1,4 @@
-''' <summary>Issue 7: the Device Control dialog's AUX modes of the Classics, clear logs, OK and Cancel.</summary>
+''' <summary>The Device Control dialog's AUX modes of the Classics, clear logs, OK and Cancel.</summary>
 Public Class DeviceControlTests
 
     ''' <summary>

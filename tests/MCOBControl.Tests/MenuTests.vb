@@ -1,5 +1,5 @@
 
-''' <summary>Issue 6: the menu, the settings form and the message dialog.</summary>
+''' <summary>The menu, the settings form and the message dialog.</summary>
 Public Class MenuTests
 
     <Fact>

@@ -1,5 +1,5 @@
 
-''' <summary>Issue 2: the main window starts with the saved settings applied.</summary>
+''' <summary>The main window starts with the saved settings applied.</summary>
 Public Class StartTests
 
     <Fact>
