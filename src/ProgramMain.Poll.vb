@@ -32,7 +32,7 @@ Partial Public Class ProgramMain
         '----------- Let Grab The WB New Classic Unit Data ---------------
         GetClassic1Data()
         '-------------- Toke Care Of some Common Place Holder and Common Info ----------------
-        If ReturnedRegisters1.Length = "151" Or ReturnedRegisters1.Length = 0 Then
+        If ReturnedRegisters1.Length = 151 Or ReturnedRegisters1.Length = 0 Then
             ExceptionMessageTextLabel.Text = ExceptionMessage1
             ErrorPicture_Box1.Visible = True
             ' Exit Sub comes after SkipIt so that Classic 1's values are not read from a failed
@@ -44,7 +44,6 @@ Partial Public Class ProgramMain
             '---------------- Get the Relay Settings ------------------------
             Dim TempDec1, TempDec5 As Decimal
             Dim Clas1_ValShife As UInt32
-            Dim ValueResult As UInt16
             Dim FloatTime As String
             Dim ChargState As String
 
@@ -74,7 +73,6 @@ Partial Public Class ProgramMain
                 AUG1LedBox.Image = My.Resources.led_red
             End If
             '------------  Update the Classic AUX2LedBox Status  
-            TempDec1 = ReturnedRegisters1(28)
             Clas1_ValShife = ReturnedRegisters1(28)
             ' Shifting left 16 and then right 31 keeps only bit 15 of register 28. A register
             ' value of 0x8000 gives 1, and 0x7FFF gives 0.
@@ -259,7 +257,7 @@ Partial Public Class ProgramMain
         '----------- Let Grab Classic 2 Data ---------------
         GetClassic2Data()
         '-------------- Toke Care Of some Common Place Holder and Common Info ----------------
-        If ReturnedRegisters2.Length = "151" Or ReturnedRegisters2.Length = 0 Then
+        If ReturnedRegisters2.Length = 151 Or ReturnedRegisters2.Length = 0 Then
             ErrorPicture_Box1.Visible = True
             Exit Sub
         Else
@@ -270,7 +268,6 @@ Partial Public Class ProgramMain
                 '---------------- Get the Relay Settings ------------------------
                 Dim TempDec3 As Decimal
                 Dim Classic2_ValShife As UInt32
-                Dim ValueResult As UInt16
                 Dim FloatTime As String
                 Dim ChargState As String
 
@@ -371,7 +368,6 @@ Partial Public Class ProgramMain
             '---------------- Get the Relay Settings ------------------------
             Dim TempDec3, TempDec5 As Decimal
             Dim Classic3ValShife As UInt32
-            Dim ValueResult As UInt16
             Dim FloatTime As String
             Dim ChargState As String
 

@@ -1,6 +1,5 @@
 Option Explicit On
 
-Imports RJCodeAdvance.RJControls
 Imports System.IO.Ports
 Imports System.Threading
 Imports System.ComponentModel
