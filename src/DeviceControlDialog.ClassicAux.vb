@@ -136,7 +136,7 @@ Partial Public Class DeviceControlDialog
             Case Else
                 MyDialogBoxForm.MyDialogBoxMsg = "Error : Invalid ClassicId Set RadioButtons"
                 MyDialogBoxForm.MyDialogBoxType = 3
-                Dim result As DialogResult = MyDialogBoxForm.ShowDialog()
+                MyDialogBoxForm.ShowDialog()
 
                 Exit Sub
         End Select
@@ -190,7 +190,7 @@ Partial Public Class DeviceControlDialog
             Else
                 MyDialogBoxForm.MyDialogBoxMsg = "Error : Invalid ClassicId "
                 MyDialogBoxForm.MyDialogBoxType = 3
-                Dim result As DialogResult = MyDialogBoxForm.ShowDialog()
+                MyDialogBoxForm.ShowDialog()
                 Return -1
             End If
             ' pass the new value to the proper bit fields for this updating
@@ -223,7 +223,7 @@ Partial Public Class DeviceControlDialog
                 If NewMode < 0 Or NewMode > 2 Then
                     MyDialogBoxForm.MyDialogBoxMsg = "Error : Invalid Aux Mode Value "
                     MyDialogBoxForm.MyDialogBoxType = 3
-                    Dim result As DialogResult = MyDialogBoxForm.ShowDialog()
+                    MyDialogBoxForm.ShowDialog()
                     Return -1
                 End If
             End If
@@ -255,7 +255,7 @@ Partial Public Class DeviceControlDialog
                     MyDialogBoxForm.MyDialogBoxMsg = "Requested Remote Device Address " & ClassicIpAddr & ":" & ClassicPort &
                         "Dns lookup Failed,  Check Settings, Ip Address " & Chr(13) & DnsErrorText
                     MyDialogBoxForm.MyDialogBoxType = 3
-                    Dim result As DialogResult = MyDialogBoxForm.ShowDialog()
+                    MyDialogBoxForm.ShowDialog()
                     Select Case ClassicId
                         Case (1)
                             C1ControlErrLabel.Text = ClassicDllErrorText
@@ -372,7 +372,7 @@ Partial Public Class DeviceControlDialog
 
             MyDialogBoxForm.MyDialogBoxMsg = (" Error: Program Exception, " & Chr(13)) & ex.Message
             MyDialogBoxForm.MyDialogBoxType = 1
-            Dim result As DialogResult = MyDialogBoxForm.ShowDialog()
+            MyDialogBoxForm.ShowDialog()
             Select Case ClassicId
                 Case (1)
                     C1ControlErrLabel.Text = ClassicDllErrorText

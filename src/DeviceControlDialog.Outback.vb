@@ -83,7 +83,7 @@ Partial Public Class DeviceControlDialog
                 Else
                     MyDialogBoxForm.MyDialogBoxMsg = "Requested Remote Device Address " & axsipAddress & ":" & axstcpPort & "  Dns lookup Failed,  Check Settings, Ip Address " & Chr(13) & DnsErrorText
                     MyDialogBoxForm.MyDialogBoxType = 3
-                    Dim Result = MyDialogBoxForm.ShowDialog()
+                    MyDialogBoxForm.ShowDialog()
                     isInitialised = True
                     Exit Sub
                 End If
@@ -104,7 +104,7 @@ Partial Public Class DeviceControlDialog
                        "-2 = Outback AXS Device Not Detected at ip and/or port!" & System.Environment.NewLine & _
                        " Please Check Settings and or Try Again"
                         MyDialogBoxForm.MyDialogBoxType = 3
-                        Dim Result = MyDialogBoxForm.ShowDialog()
+                        MyDialogBoxForm.ShowDialog()
                         isInitialised = True
                         Exit Sub
                     End If
@@ -112,7 +112,7 @@ Partial Public Class DeviceControlDialog
                 Catch Ex As Exception
                     MyDialogBoxForm.MyDialogBoxMsg = "conection Error MainUpdate, ErrorCode: " & Ex.Message
                     MyDialogBoxForm.MyDialogBoxType = 3
-                    Dim Result = MyDialogBoxForm.ShowDialog()
+                    MyDialogBoxForm.ShowDialog()
                     isInitialised = True
                     Exit Sub
                 End Try
@@ -219,7 +219,7 @@ Partial Public Class DeviceControlDialog
         Else
             MyDialogBoxForm.MyDialogBoxMsg = "Update Data Error Occurred, FX Inverter Not Found" & vbCr & "Error isFX: " & err
             MyDialogBoxForm.MyDialogBoxType = 3
-            Dim Resut = MyDialogBoxForm.ShowDialog()
+            MyDialogBoxForm.ShowDialog()
             isInitialised = True
             Exit Sub
         End If
@@ -395,7 +395,7 @@ Partial Public Class DeviceControlDialog
             Catch Ex As Exception
                 MyDialogBoxForm.MyDialogBoxMsg = "Error : Changing Change_UseAC_Mode," & vbCr & "Error : " & Ex.Message
                 MyDialogBoxForm.MyDialogBoxType = 3
-                Dim Result = MyDialogBoxForm.ShowDialog()
+                MyDialogBoxForm.ShowDialog()
             End Try
 
             ToolTipConnect.Hide(ObControlGroupBox)
@@ -443,7 +443,7 @@ Partial Public Class DeviceControlDialog
             Catch Ex As Exception
                 MyDialogBoxForm.MyDialogBoxMsg = "Error : Changeing ChangeCharge_Mode," & vbCr & "Error : " & Ex.Message
                 MyDialogBoxForm.MyDialogBoxType = 1
-                Dim Result = MyDialogBoxForm.ShowDialog()
+                MyDialogBoxForm.ShowDialog()
             End Try
             ToolTipConnect.Hide(ObControlGroupBox)
             ToolTipConnect.ToolTipTitle = ""
@@ -490,7 +490,7 @@ Partial Public Class DeviceControlDialog
             Catch Ex As Exception
                 MyDialogBoxForm.MyDialogBoxMsg = " Error: Change_Inverter_Mode " & vbCr & "Error : " & Ex.Message
                 MyDialogBoxForm.MyDialogBoxType = 1
-                Dim Result = MyDialogBoxForm.ShowDialog()
+                MyDialogBoxForm.ShowDialog()
             End Try
             ToolTipConnect.Hide(ObControlGroupBox)
             ToolTipConnect.ToolTipTitle = ""

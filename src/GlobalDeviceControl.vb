@@ -71,7 +71,7 @@ Module GlobalDeviceControl
                     ClassicDllErrorText = "Write Unlock Error " & vbCr & ErrorText
                     My.Forms.MyDialogBoxForm.MyDialogBoxMsg = CStr(Result) & " Error: Write Unlock, " & vbCr & ErrorText
                     My.Forms.MyDialogBoxForm.MyDialogBoxType = 3
-                    Dim Answer As DialogResult = My.Forms.MyDialogBoxForm.ShowDialog()
+                    My.Forms.MyDialogBoxForm.ShowDialog()
                     DisconnectClassic()
                     Return -1
                 End If
@@ -79,7 +79,7 @@ Module GlobalDeviceControl
                 ClassicDllErrorText = ClassicDllErrorText & "Write Unlock Error, Check Password = " & SnPasword
                 My.Forms.MyDialogBoxForm.MyDialogBoxMsg = " Error: Write Unlock, Check Password  "
                 My.Forms.MyDialogBoxForm.MyDialogBoxType = 3
-                Dim Answer As DialogResult = My.Forms.MyDialogBoxForm.ShowDialog()
+                My.Forms.MyDialogBoxForm.ShowDialog()
                 DisconnectClassic()
                 Return -1
             End If
@@ -88,7 +88,7 @@ Module GlobalDeviceControl
             ClassicDllErrorText = "Write Unlock Error " & ErrorText & Environment.NewLine
             My.Forms.MyDialogBoxForm.MyDialogBoxMsg = " Error: Write Unlock  " & vbCr & ErrorText & ex.Message
             My.Forms.MyDialogBoxForm.MyDialogBoxType = 3
-            Dim Answer As DialogResult = My.Forms.MyDialogBoxForm.ShowDialog()
+            My.Forms.MyDialogBoxForm.ShowDialog()
             DisconnectClassic()
             Return -1
         End Try
@@ -117,7 +117,7 @@ Module GlobalDeviceControl
             ClassicDllErrorText = " Error: Connecting To Classic " & ErrorText
             My.Forms.MyDialogBoxForm.MyDialogBoxMsg = CStr(ConnectResult) & " Error: Connecting To Classic  " & Ip & vbCr & ErrorText & vbCr & ex.Message
             My.Forms.MyDialogBoxForm.MyDialogBoxType = 3
-            Dim Answer As DialogResult = My.Forms.MyDialogBoxForm.ShowDialog()
+            My.Forms.MyDialogBoxForm.ShowDialog()
             DisconnectClassic()
             Return 0
         End Try

@@ -46,7 +46,7 @@ Partial Public Class ProgramMain
                 AXS_Disconnect()
                 MyDialogBoxForm.MyDialogBoxMsg = "Error occurred, ErrorCode: " & ex.Message
                 MyDialogBoxForm.MyDialogBoxType = 3
-                Dim result As System.Windows.Forms.DialogResult = MyDialogBoxForm.ShowDialog()
+                MyDialogBoxForm.ShowDialog()
 
                 ConectLedBoxOb.Image = My.Resources.led_yellow
                 ExceptionMessageOb = "OutBack AXS Inverter Not Available No Device Found At  Ip/Port  " & AXS_Ip & ":" & AXS_Port

@@ -79,8 +79,7 @@ Partial Public Class TabedDatamain
             AxsErrorLabel1.Text = "ConnectToClassic Error occurred, ErrorCode: " & ex.Message & "  " & CTabSt & Environment.NewLine
             MyDialogBoxForm.MyDialogBoxMsg = " Error: ConnectToClassic , " & ClassicTabipAddress & Chr(13) & Erstr & Chr(13) & ex.Message
             MyDialogBoxForm.MyDialogBoxType = 3
-            Dim DBresult As DialogResult
-            DBresult = MyDialogBoxForm.ShowDialog()
+            MyDialogBoxForm.ShowDialog()
         End Try
         ' This block runs even after the connect attempt threw. CTabSt keeps its last value, 0 if
         ' ConnectToClassic never returned, so a failed attempt reaches the Else branch rather than
@@ -213,8 +212,7 @@ Partial Public Class TabedDatamain
                     'Close dialog then Show dialog for errors
                     MyDialogBoxForm.MyDialogBoxMsg = "Disconnect Error Occurred , " & ClassicTabipAddress & Chr(13) & Erstr & Chr(13) & Me_ex.Message
                     MyDialogBoxForm.MyDialogBoxType = 3
-                    Dim DBresult As DialogResult
-                    DBresult = MyDialogBoxForm.ShowDialog()
+                    MyDialogBoxForm.ShowDialog()
                 End Try
                 ' On failure paths the tooltip is not hidden here; it disappears on its own after
                 ' the 3000 ms given when it was shown.
@@ -225,16 +223,14 @@ Partial Public Class TabedDatamain
                 AxsErrorLabel1.Text = CTabSt & ": " & ConnErstr
                 MyDialogBoxForm.MyDialogBoxMsg = "Connect Error Occurred , " & ClassicTabipAddress & ": " & ClassicTabtcpPort & Chr(13) & " May be busy or Bad Ip Or Port ?  ?" & Chr(13) & Erstr
                 MyDialogBoxForm.MyDialogBoxType = 3
-                Dim DBresult As DialogResult
-                DBresult = MyDialogBoxForm.ShowDialog()
+                MyDialogBoxForm.ShowDialog()
             ElseIf CTabSt = -2 Then
                 ConnErstr = "Classic Not Detected at ip or port!"
                 AxsErrorLabel1.Text = AxsErrorLabel1.Text & Environment.NewLine & ConnErstr & ClassicTabipAddress & ": " & ClassicTabtcpPort
                 'Close dialog then Show dialog for errors
                 MyDialogBoxForm.MyDialogBoxMsg = "Connected To " & ClassicTabipAddress & "Classic Not Detected at port : " & ClassicTabtcpPort & Chr(13) & " May be busy or Bad Ip Or Port ?  ?" & Chr(13) & Erstr
                 MyDialogBoxForm.MyDialogBoxType = 3
-                Dim DBresult As DialogResult
-                DBresult = MyDialogBoxForm.ShowDialog()
+                MyDialogBoxForm.ShowDialog()
 
             ElseIf CTabSt = -3 Then
                 ConnErstr = "modbus_read_registers 4101 error"
@@ -242,8 +238,7 @@ Partial Public Class TabedDatamain
                 'Close dialog then Show dialog for errors
                 MyDialogBoxForm.MyDialogBoxMsg = "Connected To " & ClassicTabipAddress & " : " & ClassicTabtcpPort & Chr(13) & " modbus_read_registers 4101 error" & Chr(13) & Erstr
                 MyDialogBoxForm.MyDialogBoxType = 3
-                Dim DBresult As DialogResult
-                DBresult = MyDialogBoxForm.ShowDialog()
+                MyDialogBoxForm.ShowDialog()
             Else
                 AxsErrorLabel1.Text = AxsErrorLabel1.Text & Environment.NewLine & CTabSt & Environment.NewLine
             End If
@@ -291,8 +286,7 @@ Partial Public Class TabedDatamain
             'Close dialog then Show dialog for errors
             MyDialogBoxForm.MyDialogBoxMsg = "Disconnect Error Occurred , " & ClassicTabipAddress & Chr(13) & ex.Message
             MyDialogBoxForm.MyDialogBoxType = 3
-            Dim DBresult As DialogResult
-            DBresult = MyDialogBoxForm.ShowDialog()
+            MyDialogBoxForm.ShowDialog()
         End Try
     End Sub
 
@@ -310,8 +304,7 @@ Partial Public Class TabedDatamain
             'Close dialog then Show dialog for errors
             MyDialogBoxForm.MyDialogBoxMsg = "Error Occurred" & Chr(13) & "ErrorCode: " & ex.Message
             MyDialogBoxForm.MyDialogBoxType = 3
-            Dim DBresult As DialogResult
-            DBresult = MyDialogBoxForm.ShowDialog()
+            MyDialogBoxForm.ShowDialog()
         End Try
         Try
             Dim dllstatus As Integer = TestClassicDll()
@@ -319,8 +312,7 @@ Partial Public Class TabedDatamain
             'Close dialog then Show dialog for errors
             MyDialogBoxForm.MyDialogBoxMsg = "Error Occurred" & Chr(13) & "ErrorCode: " & ex.Message
             MyDialogBoxForm.MyDialogBoxType = 3
-            Dim DBresult As DialogResult
-            DBresult = MyDialogBoxForm.ShowDialog()
+            MyDialogBoxForm.ShowDialog()
         End Try
 
         axsipAddress = My.Settings.AxsSettingsIPAddress
@@ -339,7 +331,6 @@ Partial Public Class TabedDatamain
         Dim masterfieldnumber, passval As Integer
         Dim warnresult As Object
         Dim rowvar As Short
-        Dim DBresult As DialogResult
         ' RowIndex >= 0 ignores clicks on the header row. The column is looked up by name, so
         ' reordering columns does not break the check.
         If e.RowIndex >= 0 And e.ColumnIndex = Classic3DataGridView.Columns("CT3WriteDataGridViewButtonColumn4").Index Then
@@ -384,7 +375,7 @@ Partial Public Class TabedDatamain
                                 'Close dialog then Show dialog for errors
                                 MyDialogBoxForm.MyDialogBoxMsg = "Refresh Data Page, Error Occurred" & Chr(13) & "ErrorCode: " & ex.Message
                                 MyDialogBoxForm.MyDialogBoxType = 3
-                                DBresult = MyDialogBoxForm.ShowDialog()
+                                MyDialogBoxForm.ShowDialog()
                             End Try
                         Else
                             AxsErrorLabel1.Text = GetLastCProgramError()
@@ -404,7 +395,7 @@ Partial Public Class TabedDatamain
                             'Close dialog then Show dialog for errors
                             MyDialogBoxForm.MyDialogBoxMsg = "Refresh Data Page, Error Occurred" & Chr(13) & "ErrorCode: " & ex.Message
                             MyDialogBoxForm.MyDialogBoxType = 3
-                            DBresult = MyDialogBoxForm.ShowDialog()
+                            MyDialogBoxForm.ShowDialog()
                         End Try
                     Else
                         AxsErrorLabel1.Text = GetLastCProgramError()
@@ -417,8 +408,7 @@ Partial Public Class TabedDatamain
                     ' dialog includes that number.
                     MyDialogBoxForm.MyDialogBoxMsg = "Not Writable error" & masterfieldnumber
                     MyDialogBoxForm.MyDialogBoxType = 3
-                    Dim NotWriteResult As DialogResult
-                    NotWriteResult = MyDialogBoxForm.ShowDialog()
+                    MyDialogBoxForm.ShowDialog()
                 End If
 
             Catch ex As Exception

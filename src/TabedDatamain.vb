@@ -72,14 +72,14 @@ Partial Public Class TabedDatamain
                         MainUpdateAxs.ExceptionMessageAXS = "Error Disconnect AXS "
                         MyDialogBoxForm.MyDialogBoxMsg = "Error geting AXS Data & Disconnect Error Occurred" & vbCr & "ErrorCode: " & ex.Message
                         MyDialogBoxForm.MyDialogBoxType = 3
-                        Dim ddialogresult As DialogResult = MyDialogBoxForm.ShowDialog
+                        MyDialogBoxForm.ShowDialog()
                     End Try
                     ' This runs whether or not the disconnect succeeded, so a failed disconnect
                     ' shows two dialogs in a row.
                     MyDialogBoxForm.MyDialogBoxMsg = "Error geting AXS Data "
                     MyDialogBoxForm.MyDialogBoxType = 3
 
-                    Dim dialogAnswer As DialogResult = MyDialogBoxForm.ShowDialog
+                    MyDialogBoxForm.ShowDialog()
 
                 End If
                 ' After the decrement above, this returns to the tab the user was on. For example,
@@ -136,7 +136,7 @@ Partial Public Class TabedDatamain
                 Else
                     MyDialogBoxForm.MyDialogBoxMsg = "Not Writable Error, Field " & AxsFieldNum
                     MyDialogBoxForm.MyDialogBoxType = 3
-                    Dim dialogAnswer As DialogResult = MyDialogBoxForm.ShowDialog
+                    MyDialogBoxForm.ShowDialog()
                 End If
             Catch ex As Exception
                 ' Errors in this handler go to AxsErrorLabel1 only; no dialog is shown for them.
@@ -176,7 +176,7 @@ Partial Public Class TabedDatamain
                 Else
                     MyDialogBoxForm.MyDialogBoxMsg = "Not Writable Error, Field " & AxsFieldNum
                     MyDialogBoxForm.MyDialogBoxType = 3
-                    Dim dialogAnswer As DialogResult = MyDialogBoxForm.ShowDialog
+                    MyDialogBoxForm.ShowDialog()
                 End If
             Catch ex As Exception
                 AxsErrorLabel1.Text = "Error occurred, ErrorCode: " & ex.Message
@@ -213,7 +213,7 @@ Partial Public Class TabedDatamain
                 Else
                     MyDialogBoxForm.MyDialogBoxMsg = "Not Writable Error, Field " & AxsFieldNum
                     MyDialogBoxForm.MyDialogBoxType = 3
-                    Dim dialogAnswer As DialogResult = MyDialogBoxForm.ShowDialog
+                    MyDialogBoxForm.ShowDialog()
                 End If
             Catch ex As Exception
                 AxsErrorLabel1.Text = "Error occurred, ErrorCode: " & ex.Message
@@ -251,7 +251,7 @@ Partial Public Class TabedDatamain
                 Else
                     MyDialogBoxForm.MyDialogBoxMsg = "Not Writable Error, Field " & AxsFieldNum
                     MyDialogBoxForm.MyDialogBoxType = 3
-                    Dim dialogAnswer As DialogResult = MyDialogBoxForm.ShowDialog
+                    MyDialogBoxForm.ShowDialog()
                 End If
             Catch ex As Exception
                 AxsErrorLabel1.Text = "Error occurred, ErrorCode: " & ex.Message
@@ -289,7 +289,7 @@ Partial Public Class TabedDatamain
                 Else
                     MyDialogBoxForm.MyDialogBoxMsg = "Not Writable Error, Field " & AxsFieldNum
                     MyDialogBoxForm.MyDialogBoxType = 3
-                    Dim dialogAnswer As DialogResult = MyDialogBoxForm.ShowDialog
+                    MyDialogBoxForm.ShowDialog()
                 End If
             Catch ex As Exception
                 AxsErrorLabel1.Text = "Error occurred, ErrorCode: " & ex.Message
@@ -327,7 +327,7 @@ Partial Public Class TabedDatamain
                 Else
                     MyDialogBoxForm.MyDialogBoxMsg = "Not Writable Error, Field " & AxsFieldNum
                     MyDialogBoxForm.MyDialogBoxType = 3
-                    Dim dialogAnswer As DialogResult = MyDialogBoxForm.ShowDialog
+                    MyDialogBoxForm.ShowDialog()
                 End If
             Catch ex As Exception
                 AxsErrorLabel1.Text = "Error occurred, ErrorCode: " & ex.Message
@@ -365,7 +365,7 @@ Partial Public Class TabedDatamain
                 Else
                     MyDialogBoxForm.MyDialogBoxMsg = "Not Writable Error, Field " & AxsFieldNum
                     MyDialogBoxForm.MyDialogBoxType = 3
-                    Dim dialogAnswer As DialogResult = MyDialogBoxForm.ShowDialog
+                    MyDialogBoxForm.ShowDialog()
                 End If
             Catch ex As Exception
                 AxsErrorLabel1.Text = "Error occurred, ErrorCode: " & ex.Message
@@ -403,7 +403,7 @@ Partial Public Class TabedDatamain
                 Else
                     MyDialogBoxForm.MyDialogBoxMsg = "Not Writable Error, Field " & AxsFieldNum
                     MyDialogBoxForm.MyDialogBoxType = 3
-                    Dim dialogAnswer As DialogResult = MyDialogBoxForm.ShowDialog
+                    MyDialogBoxForm.ShowDialog()
                 End If
             Catch ex As Exception
                 AxsErrorLabel1.Text = "Error occurred, ErrorCode: " & ex.Message
@@ -442,7 +442,7 @@ Partial Public Class TabedDatamain
                 Else
                     MyDialogBoxForm.MyDialogBoxMsg = "Not Writable Error, Field " & AxsFieldNum
                     MyDialogBoxForm.MyDialogBoxType = 3
-                    Dim dialogAnswer As DialogResult = MyDialogBoxForm.ShowDialog
+                    MyDialogBoxForm.ShowDialog()
                 End If
             Catch ex As Exception
                 AxsErrorLabel1.Text = "Error occurred, ErrorCode: " & ex.Message
@@ -482,7 +482,7 @@ Partial Public Class TabedDatamain
                 Else
                     MyDialogBoxForm.MyDialogBoxMsg = "Not Writable Error, Field " & AxsFieldNum
                     MyDialogBoxForm.MyDialogBoxType = 3
-                    Dim dialogAnswer As DialogResult = MyDialogBoxForm.ShowDialog
+                    MyDialogBoxForm.ShowDialog()
                 End If
             Catch ex As Exception
                 AxsErrorLabel1.Text = "Error occurred, ErrorCode: " & ex.Message
