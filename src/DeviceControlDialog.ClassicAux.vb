@@ -237,7 +237,7 @@ Partial Public Class DeviceControlDialog
             ' The stored address may be a host name rather than an IP address. In that case it is
             ' resolved by DnsLookup, and the result is used only if it is itself a valid IP
             ' address.
-            Dim ValidIp As Object = IsValidIPAddress(ClassicIpAddr)
+            Dim ValidIp As Boolean = IsValidIPAddress(ClassicIpAddr)
             If Not (ValidIp) Then
                 ' check if the this is a websit address
                 ' Lets see if we can do a dns lookup and get a ip from the internet 

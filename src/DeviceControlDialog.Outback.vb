@@ -5,9 +5,8 @@ Partial Public Class DeviceControlDialog
 
     Private Sub DeviceControlDialog_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' Masking keeps the low 16 bits so CUShort cannot overflow. For example, -1 becomes 65535
-        ' and 65537 becomes 1. Controller 1 is always updated, whatever the settings say.
-        UpdateAux12RadioButtons(1, CUShort(ReturnedRegisters1(63) And 65535))
+        ' Controller 1 is always updated, whatever the settings say.
+        UpdateAux12RadioButtons(1, ReturnedRegisters1(63))
 
         ' Base sizes are set here before any group heights are added, so reopening the dialog does
         ' not keep growing it. Each visible group adds its height to both the form and the panel,
@@ -35,7 +34,7 @@ Partial Public Class DeviceControlDialog
             C2ControlGroupBox.Text = My.Settings.Classic2Name & " Classic Controls"
             TableLayoutPanel2.Height = TableLayoutPanel2.Height + C2ControlGroupBox.Height
             Me.Height = Me.Height + C2ControlGroupBox.Height
-            UpdateAux12RadioButtons(2, CUShort(ReturnedRegisters2(63) And 65535))
+            UpdateAux12RadioButtons(2, ReturnedRegisters2(63))
         Else
             C2ControlGroupBox.Visible = False
         End If
@@ -46,7 +45,7 @@ Partial Public Class DeviceControlDialog
             C3ControlGroupBox.Text = My.Settings.Classic3Name & "  Classic Controls"
             TableLayoutPanel2.Height = TableLayoutPanel2.Height + C3ControlGroupBox.Height
             Me.Height = Me.Height + C3ControlGroupBox.Height
-            UpdateAux12RadioButtons(3, CUShort(ReturnedRegisters3(63) And 65535))
+            UpdateAux12RadioButtons(3, ReturnedRegisters3(63))
         Else
             C3ControlGroupBox.Visible = False
         End If
@@ -69,17 +68,17 @@ Partial Public Class DeviceControlDialog
 
         If My.Settings.AddOutbackAXSFXCheck = True Then
 
-            Dim vv As Object = IsValidIPAddress(axsipAddress)
+            Dim ValidIp As Boolean = IsValidIPAddress(axsipAddress)
 
             ' The setting may hold a host name rather than an IP. A resolved address replaces
             ' axsipAddress, so a later open skips the lookup.
-            If Not vv Then
+            If Not ValidIp Then
                 'Lets Look up the IP address by the name provided
-                Dim ip As String = DnsLookup(axsipAddress)
+                Dim ResolvedIp As String = DnsLookup(axsipAddress)
 
-                vv = IsValidIPAddress(ip)
-                If vv Then
-                    axsipAddress = ip
+                ValidIp = IsValidIPAddress(ResolvedIp)
+                If ValidIp Then
+                    axsipAddress = ResolvedIp
                 Else
                     MyDialogBoxForm.MyDialogBoxMsg = "Requested Remote Device Address " & axsipAddress & ":" & axstcpPort & "  Dns lookup Failed,  Check Settings, Ip Address " & Chr(13) & DnsErrorText
                     MyDialogBoxForm.MyDialogBoxType = 3
@@ -91,15 +90,15 @@ Partial Public Class DeviceControlDialog
 
             If mainAXSconnected = False Then
                 Try
-                    Dim bf As Integer = ConnectOutbackAXS(AXS_Ip, AXS_Port)
+                    Dim BlockCount As Integer = ConnectOutbackAXS(AXS_Ip, AXS_Port)
                     ' A return of 1 or more is the block count. The message lists -1 and -2, and 0
                     ' also counts as a failure. Each failure path sets isInitialised, so the Classic
                     ' controls still answer, and leaves.
-                    If bf >= 1 Then  'Device connected and ready
+                    If BlockCount >= 1 Then  'Device connected and ready
                         mainAXSconnected = True
-                        BlocksFound = bf
+                        BlocksFound = BlockCount
                     Else
-                        MyDialogBoxForm.MyDialogBoxMsg = "Failed To Connect To Outback AXS, " & bf & System.Environment.NewLine & _
+                        MyDialogBoxForm.MyDialogBoxMsg = "Failed To Connect To Outback AXS, " & BlockCount & System.Environment.NewLine & _
                        "-1 = Connection failed: bad ip or port ?" & System.Environment.NewLine & _
                        "-2 = Outback AXS Device Not Detected at ip and/or port!" & System.Environment.NewLine & _
                        " Please Check Settings and or Try Again"
@@ -386,12 +385,12 @@ Partial Public Class DeviceControlDialog
 
 
     Private Sub Change_UseAC(ByVal mode As Integer)
-        Dim ss As Integer
+        Dim WriteResult As Integer
 
 
         If mainAXSconnected = True Then
             Try
-                ss = Use_AC_Mode_Change(mode)
+                WriteResult = Use_AC_Mode_Change(mode)
             Catch Ex As Exception
                 MyDialogBoxForm.MyDialogBoxMsg = "Error : Changing Change_UseAC_Mode," & vbCr & "Error : " & Ex.Message
                 MyDialogBoxForm.MyDialogBoxType = 3
@@ -401,20 +400,21 @@ Partial Public Class DeviceControlDialog
             ToolTipConnect.Hide(ObControlGroupBox)
             ToolTipConnect.ToolTipTitle = ""
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
-            ' If Use_AC_Mode_Change throws, ss keeps its default of 0 and lands in Case Else.
-            Select Case ss
+            ' If Use_AC_Mode_Change throws, WriteResult keeps its default of 0 and lands in Case
+            ' Else.
+            Select Case WriteResult
                 Case 1
                     MessageTextLabel.Text = " Use AC Mode Change Successful, Mode = " & mode
 
                 Case -3
-                    MessageTextLabel.Text = ss & "  Use AC Mode Change Write Failed"
+                    MessageTextLabel.Text = WriteResult & "  Use AC Mode Change Write Failed"
                 Case Else
 
-                    MessageTextLabel.Text = ss & "  Error Changing Mode"
+                    MessageTextLabel.Text = WriteResult & "  Error Changing Mode"
             End Select
             ' On failure the radios are refreshed from the device, so the selection goes back to
             ' the device's real state.
-            If ss <> 1 Then
+            If WriteResult <> 1 Then
                 UpDateFormDisplay()
             End If
 
@@ -427,7 +427,7 @@ Partial Public Class DeviceControlDialog
     ''' restores the cursor, even when the write throws.
     ''' </summary>
     Private Sub ChangeCharge_Mode(ByVal mode As Integer)
-        Dim ss As Integer
+        Dim WriteResult As Integer
         If mainAXSconnected = True Then
             Try
                 ToolTipConnect.BackColor = Color.BlanchedAlmond
@@ -438,7 +438,7 @@ Partial Public Class DeviceControlDialog
                                     "There may be a delay if the Device is not found ", ObControlGroupBox, ObControlGroupBox.Location.X + 5, ObControlGroupBox.Location.Y + 5, 3000)
                 System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
                 MessageTextLabel.Text = ""
-                ss = Charge_Mode_Change(mode)
+                WriteResult = Charge_Mode_Change(mode)
 
             Catch Ex As Exception
                 MyDialogBoxForm.MyDialogBoxMsg = "Error : Changeing ChangeCharge_Mode," & vbCr & "Error : " & Ex.Message
@@ -448,22 +448,22 @@ Partial Public Class DeviceControlDialog
             ToolTipConnect.Hide(ObControlGroupBox)
             ToolTipConnect.ToolTipTitle = ""
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
-            Select Case ss
+            Select Case WriteResult
                 Case 1
                     MessageTextLabel.Text = " Charge Mode Change Successful, Mode = " & mode
 
 
                 Case -3
-                    MessageTextLabel.Text = ss & "  Charge Mode Change Write Failed"
+                    MessageTextLabel.Text = WriteResult & "  Charge Mode Change Write Failed"
                 Case Else
 
-                    MessageTextLabel.Text = ss & "  Error Changing Mode"
+                    MessageTextLabel.Text = WriteResult & "  Error Changing Mode"
 
             End Select
             ' The display is refreshed after every charge write, and a second time when the write
             ' did not report 1.
             UpDateFormDisplay()
-            If ss <> 1 Then
+            If WriteResult <> 1 Then
                 UpDateFormDisplay()
             End If
 
@@ -473,7 +473,7 @@ Partial Public Class DeviceControlDialog
     End Sub
 
     Private Sub Change_Inverter_Mode(ByVal mode As Integer)
-        Dim ss As Integer
+        Dim WriteResult As Integer
         If mainAXSconnected = True Then
             Try
                 ToolTipConnect.BackColor = Color.BlanchedAlmond
@@ -485,7 +485,7 @@ Partial Public Class DeviceControlDialog
                 System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 
                 MessageTextLabel.Text = ""
-                ss = Inverter_Mode_Change(mode)
+                WriteResult = Inverter_Mode_Change(mode)
 
             Catch Ex As Exception
                 MyDialogBoxForm.MyDialogBoxMsg = " Error: Change_Inverter_Mode " & vbCr & "Error : " & Ex.Message
@@ -496,19 +496,19 @@ Partial Public Class DeviceControlDialog
             ToolTipConnect.ToolTipTitle = ""
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
 
-            Select Case ss
+            Select Case WriteResult
 
                 Case 1
                     MessageTextLabel.Text = " Inverter Mode Change Successful, Mode = " & mode
 
                 Case -3
-                    MessageTextLabel.Text = ss & "  Inverter Mode Change Write Failed"
+                    MessageTextLabel.Text = WriteResult & "  Inverter Mode Change Write Failed"
 
                 Case Else
-                    MessageTextLabel.Text = ss & "  Error Changing Mode"
+                    MessageTextLabel.Text = WriteResult & "  Error Changing Mode"
 
             End Select
-            If ss <> 1 Then
+            If WriteResult <> 1 Then
                 UpDateFormDisplay()
             End If
         End If

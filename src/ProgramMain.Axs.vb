@@ -24,7 +24,7 @@ Partial Public Class ProgramMain
             Cursor.Current = Cursors.WaitCursor
 
             AXS_Ip = My.Settings.OutbackAXSIPT
-            AXS_Port = CInt(My.Settings.OutbackAXSPort)
+            AXS_Port = My.Settings.OutbackAXSPort
 
             ' Below 150 px wide the box only has room for the configured name.
             If OutbackGroupBox1.Width >= 150 Then
@@ -167,7 +167,7 @@ Partial Public Class ProgramMain
                 tempValueNum = CDec(B2aryfieldsDataFields(48).RawData)
                 ' Celsius to Fahrenheit: 25 becomes 77.0 F.
                 tempValueNum = ((tempValueNum * 9) / 5) + 32
-                ObDataAuxTemp.Text = CDec(Decimal.Round(tempValueNum, 1)) & " F"
+                ObDataAuxTemp.Text = Decimal.Round(tempValueNum, 1) & " F"
 
                 If My.Settings.AutoChargeOnChec Then
                     AutoChargeOnCheckPictureBox.Image = My.Resources.led_green

@@ -17,7 +17,7 @@ Partial Public Class TabedDatamain
         Dim Erstr As String = ""
         Dim Err_Reg_02 As Integer = 0
         Dim ConnErstr As String
-        Dim legCM As Object
+        Dim ValidIp As Boolean
         Dim CFieldNumber As Integer
         Dim numnums As Integer
 
@@ -32,12 +32,12 @@ Partial Public Class TabedDatamain
         ' If resolution fails, the method exits before any connection attempt, so the wait cursor
         ' and tooltip are never shown. An empty setting is not looked up (that gives this
         ' computer's address): it opens the settings form below.
-        legCM = IsValidIPAddress(ClassicTabipAddress)
-        If Not legCM And ClassicTabipAddress <> "" Then
-            Dim nwi As String = DnsLookup(ClassicTabipAddress)
-            legCM = IsValidIPAddress(nwi)
-            If legCM Then
-                ClassicTabipAddress = nwi
+        ValidIp = IsValidIPAddress(ClassicTabipAddress)
+        If Not ValidIp And ClassicTabipAddress <> "" Then
+            Dim ResolvedIp As String = DnsLookup(ClassicTabipAddress)
+            ValidIp = IsValidIPAddress(ResolvedIp)
+            If ValidIp Then
+                ClassicTabipAddress = ResolvedIp
             Else
                 AxsErrorLabel1.Text = "Requested Remote Device Address " & ClassicTabipAddress & ":" & ClassicTabtcpPort & "  Dns lookup Failed,  Check Settings, Ip Address " & Chr(13) & DnsErrorText
                 Exit Sub
@@ -61,13 +61,13 @@ Partial Public Class TabedDatamain
             ' A positive result is the controller model and means the connection is open. The
             ' values -1, -2 and -3 are the failure codes handled below, and any other value is
             ' printed as it is.
-            CTabSt = ConnectToClassic(ClassicTabipAddress, CInt(ClassicTabtcpPort))
+            CTabSt = ConnectToClassic(ClassicTabipAddress, ClassicTabtcpPort)
 
             ' The setting is saved only when it actually changes, so a successful connect does not
             ' write the settings file every time.
             If CTabSt > 0 Then
-                CModel = CInt(CTabSt)
-                If Not CBool(My.Settings.IsClassic) Then
+                CModel = CTabSt
+                If Not My.Settings.IsClassic Then
                     My.Settings.IsClassic = True
                     My.Settings.Save()
                 End If
