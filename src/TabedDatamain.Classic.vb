@@ -19,7 +19,7 @@ Partial Public Class TabedDatamain
         Dim ConnErstr As String
         Dim ValidIp As Boolean
         Dim CFieldNumber As Integer
-        Dim numnums As Integer
+        Dim FieldIndex As Integer
 
         AxsErrorLabel1.Text = ""
 
@@ -95,38 +95,38 @@ Partial Public Class TabedDatamain
                 ' at least that many elements.
                 Dim lastfield As Integer = 14
                 'Data Fields Classic Block 1
-                For numnums = 0 To lastfield
-                    C1aryfieldsDataFields(numnums).fieldID = numnums
+                For FieldIndex = 0 To lastfield
+                    C1aryfieldsDataFields(FieldIndex).fieldID = FieldIndex
                     ' Every GetLast... call below comes after GetCFieldByBlock for the same field.
                     ' Keep that order so the suffix, name, number and address belong to this
                     ' field.
-                    C1aryfieldsDataFields(numnums).Value = GetCFieldByBlock(1, numnums)
+                    C1aryfieldsDataFields(FieldIndex).Value = GetCFieldByBlock(1, FieldIndex)
                     ' A "ProgramError" value does not stop the loop. It is only counted, and the
                     ' total is reported after disconnecting.
-                    If C1aryfieldsDataFields(numnums).Value = "ProgramError" Then Err_Reg_02 += 1
-                    C1aryfieldsDataFields(numnums).FieldSuffix = GetLastCFieldSufx()
-                    C1aryfieldsDataFields(numnums).MasterFieldNum = GetLastCFieldNumber()
-                    C1aryfieldsDataFields(numnums).FieldName = GetLastCFieldName()
-                    If GetIsCFieldWrite(C1aryfieldsDataFields(numnums).MasterFieldNum) Then C1aryfieldsDataFields(numnums).Write = "Write Value"
+                    If C1aryfieldsDataFields(FieldIndex).Value = "ProgramError" Then Err_Reg_02 += 1
+                    C1aryfieldsDataFields(FieldIndex).FieldSuffix = GetLastCFieldSufx()
+                    C1aryfieldsDataFields(FieldIndex).MasterFieldNum = GetLastCFieldNumber()
+                    C1aryfieldsDataFields(FieldIndex).FieldName = GetLastCFieldName()
+                    If GetIsCFieldWrite(C1aryfieldsDataFields(FieldIndex).MasterFieldNum) Then C1aryfieldsDataFields(FieldIndex).Write = "Write Value"
                     Dim rawadduse As Integer = GetRawFieldVal()
                     ' GetRawFieldVal returns 9999 when no raw value exists. In that case the raw
                     ' column shows text instead of calling GetLastCrawDat.
                     If rawadduse = 9999 Then
-                        C1aryfieldsDataFields(numnums).RawData = "NOT available"
+                        C1aryfieldsDataFields(FieldIndex).RawData = "NOT available"
                     Else
-                        C1aryfieldsDataFields(numnums).RawData = GetLastCrawDat()
+                        C1aryfieldsDataFields(FieldIndex).RawData = GetLastCrawDat()
                     End If
-                    C1aryfieldsDataFields(numnums).BlockNum = 1
-                    C1aryfieldsDataFields(numnums).MbusFAdd = GetLastCModbus()
+                    C1aryfieldsDataFields(FieldIndex).BlockNum = 1
+                    C1aryfieldsDataFields(FieldIndex).MbusFAdd = GetLastCModbus()
                     ' Blocks 1 and 2 fill only ID, name and value. Only the block 3 grid carries
                     ' the write button and the raw and address columns.
                     Dim r As New DataGridViewRow
                     r.CreateCells(Me.Classic1DataGridView)
                     'should be done in set-up page
                     With r
-                        .Cells(0).Value = C1aryfieldsDataFields(numnums).fieldID
-                        .Cells(1).Value = C1aryfieldsDataFields(numnums).FieldName
-                        .Cells(2).Value = C1aryfieldsDataFields(numnums).Value & "  " & C1aryfieldsDataFields(numnums).FieldSuffix
+                        .Cells(0).Value = C1aryfieldsDataFields(FieldIndex).fieldID
+                        .Cells(1).Value = C1aryfieldsDataFields(FieldIndex).FieldName
+                        .Cells(2).Value = C1aryfieldsDataFields(FieldIndex).Value & "  " & C1aryfieldsDataFields(FieldIndex).FieldSuffix
                     End With
                     Classic1DataGridView.Rows.Add(r)
                 Next
@@ -134,30 +134,30 @@ Partial Public Class TabedDatamain
                 'Block 2
                 Classic2DataGridView.Rows.Clear()
                 lastfield = 22
-                For numnums = 0 To lastfield
-                    C2aryfieldsDataFields(numnums).fieldID = numnums
-                    C2aryfieldsDataFields(numnums).Value = GetCFieldByBlock(2, numnums)
-                    If C2aryfieldsDataFields(numnums).Value = "ProgramError" Then Err_Reg_02 += 1
-                    C2aryfieldsDataFields(numnums).FieldSuffix = GetLastCFieldSufx()
-                    C2aryfieldsDataFields(numnums).MasterFieldNum = GetLastCFieldNumber()
-                    C2aryfieldsDataFields(numnums).FieldName = GetLastCFieldName()
-                    If GetIsCFieldWrite(C2aryfieldsDataFields(numnums).MasterFieldNum) Then C2aryfieldsDataFields(numnums).Write = "Write Value"
+                For FieldIndex = 0 To lastfield
+                    C2aryfieldsDataFields(FieldIndex).fieldID = FieldIndex
+                    C2aryfieldsDataFields(FieldIndex).Value = GetCFieldByBlock(2, FieldIndex)
+                    If C2aryfieldsDataFields(FieldIndex).Value = "ProgramError" Then Err_Reg_02 += 1
+                    C2aryfieldsDataFields(FieldIndex).FieldSuffix = GetLastCFieldSufx()
+                    C2aryfieldsDataFields(FieldIndex).MasterFieldNum = GetLastCFieldNumber()
+                    C2aryfieldsDataFields(FieldIndex).FieldName = GetLastCFieldName()
+                    If GetIsCFieldWrite(C2aryfieldsDataFields(FieldIndex).MasterFieldNum) Then C2aryfieldsDataFields(FieldIndex).Write = "Write Value"
                     Dim rawadduse As Integer = GetRawFieldVal()
                     If rawadduse = 9999 Then
-                        C2aryfieldsDataFields(numnums).RawData = "NOT available"
+                        C2aryfieldsDataFields(FieldIndex).RawData = "NOT available"
                     Else
-                        C2aryfieldsDataFields(numnums).RawData = GetLastCrawDat()
+                        C2aryfieldsDataFields(FieldIndex).RawData = GetLastCrawDat()
                     End If
-                    C2aryfieldsDataFields(numnums).BlockNum = 2
-                    C2aryfieldsDataFields(numnums).MbusFAdd = GetLastCModbus()
+                    C2aryfieldsDataFields(FieldIndex).BlockNum = 2
+                    C2aryfieldsDataFields(FieldIndex).MbusFAdd = GetLastCModbus()
 
                     Dim r As New DataGridViewRow
                     r.CreateCells(Me.Classic2DataGridView)
                     'should be done in set-up page
                     With r
-                        .Cells(0).Value = C2aryfieldsDataFields(numnums).fieldID
-                        .Cells(1).Value = C2aryfieldsDataFields(numnums).FieldName
-                        .Cells(2).Value = C2aryfieldsDataFields(numnums).Value & "  " & C2aryfieldsDataFields(numnums).FieldSuffix
+                        .Cells(0).Value = C2aryfieldsDataFields(FieldIndex).fieldID
+                        .Cells(1).Value = C2aryfieldsDataFields(FieldIndex).FieldName
+                        .Cells(2).Value = C2aryfieldsDataFields(FieldIndex).Value & "  " & C2aryfieldsDataFields(FieldIndex).FieldSuffix
                     End With
                     Classic2DataGridView.Rows.Add(r)
                 Next
@@ -167,34 +167,34 @@ Partial Public Class TabedDatamain
                 lastfield = 24
                 ' Grid row n of block 3 is filled from C3aryfieldsDataFields(n). The cell click
                 ' handler relies on this, so the grid must not be sorted or filtered.
-                For numnums = 0 To lastfield
-                    C3aryfieldsDataFields(numnums).fieldID = numnums
-                    C3aryfieldsDataFields(numnums).Value = GetCFieldByBlock(3, numnums)
-                    If C3aryfieldsDataFields(numnums).Value = "ProgramError" Then Err_Reg_02 += 1
-                    C3aryfieldsDataFields(numnums).FieldSuffix = GetLastCFieldSufx()
-                    C3aryfieldsDataFields(numnums).MasterFieldNum = GetLastCFieldNumber()
-                    C3aryfieldsDataFields(numnums).FieldName = GetLastCFieldName()
-                    If GetIsCFieldWrite(C3aryfieldsDataFields(numnums).MasterFieldNum) Then C3aryfieldsDataFields(numnums).Write = "Write Value"
+                For FieldIndex = 0 To lastfield
+                    C3aryfieldsDataFields(FieldIndex).fieldID = FieldIndex
+                    C3aryfieldsDataFields(FieldIndex).Value = GetCFieldByBlock(3, FieldIndex)
+                    If C3aryfieldsDataFields(FieldIndex).Value = "ProgramError" Then Err_Reg_02 += 1
+                    C3aryfieldsDataFields(FieldIndex).FieldSuffix = GetLastCFieldSufx()
+                    C3aryfieldsDataFields(FieldIndex).MasterFieldNum = GetLastCFieldNumber()
+                    C3aryfieldsDataFields(FieldIndex).FieldName = GetLastCFieldName()
+                    If GetIsCFieldWrite(C3aryfieldsDataFields(FieldIndex).MasterFieldNum) Then C3aryfieldsDataFields(FieldIndex).Write = "Write Value"
                     CFieldNumber = GetRawFieldVal()
                     If CFieldNumber = 9999 Then
-                        C3aryfieldsDataFields(numnums).RawData = "NOT available"
+                        C3aryfieldsDataFields(FieldIndex).RawData = "NOT available"
                     Else
-                        C3aryfieldsDataFields(numnums).RawData = GetLastCrawDat()
+                        C3aryfieldsDataFields(FieldIndex).RawData = GetLastCrawDat()
                     End If
-                    C3aryfieldsDataFields(numnums).BlockNum = 3
-                    C3aryfieldsDataFields(numnums).MbusFAdd = GetLastCModbus()
+                    C3aryfieldsDataFields(FieldIndex).BlockNum = 3
+                    C3aryfieldsDataFields(FieldIndex).MbusFAdd = GetLastCModbus()
 
                     Dim r As New DataGridViewRow
                     r.CreateCells(Me.Classic3DataGridView)
                     'should be done in set-up page
                     With r
-                        .Cells(0).Value = C3aryfieldsDataFields(numnums).fieldID
-                        .Cells(1).Value = C3aryfieldsDataFields(numnums).FieldName
-                        .Cells(2).Value = C3aryfieldsDataFields(numnums).Value & "  " & C3aryfieldsDataFields(numnums).FieldSuffix
-                        .Cells(3).Value = C3aryfieldsDataFields(numnums).Write
-                        .Cells(4).Value = C3aryfieldsDataFields(numnums).MasterFieldNum
-                        .Cells(5).Value = C3aryfieldsDataFields(numnums).MbusFAdd
-                        .Cells(6).Value = C3aryfieldsDataFields(numnums).RawData
+                        .Cells(0).Value = C3aryfieldsDataFields(FieldIndex).fieldID
+                        .Cells(1).Value = C3aryfieldsDataFields(FieldIndex).FieldName
+                        .Cells(2).Value = C3aryfieldsDataFields(FieldIndex).Value & "  " & C3aryfieldsDataFields(FieldIndex).FieldSuffix
+                        .Cells(3).Value = C3aryfieldsDataFields(FieldIndex).Write
+                        .Cells(4).Value = C3aryfieldsDataFields(FieldIndex).MasterFieldNum
+                        .Cells(5).Value = C3aryfieldsDataFields(FieldIndex).MbusFAdd
+                        .Cells(6).Value = C3aryfieldsDataFields(FieldIndex).RawData
                     End With
                     Classic3DataGridView.Rows.Add(r)
                 Next
@@ -298,8 +298,7 @@ Partial Public Class TabedDatamain
         ' An exception from either library call is shown in a dialog, and Load still continues
         ' with the settings and tab setup.
         Try
-            Dim usertotal As Double
-            usertotal = Add(1, 20)
+            Add(1, 20)
         Catch ex As Exception
             'Close dialog then Show dialog for errors
             MyDialogBoxForm.MyDialogBoxMsg = "Error Occurred" & Chr(13) & "ErrorCode: " & ex.Message
@@ -307,7 +306,7 @@ Partial Public Class TabedDatamain
             MyDialogBoxForm.ShowDialog()
         End Try
         Try
-            Dim dllstatus As Integer = TestClassicDll()
+            TestClassicDll()
         Catch ex As Exception
             'Close dialog then Show dialog for errors
             MyDialogBoxForm.MyDialogBoxMsg = "Error Occurred" & Chr(13) & "ErrorCode: " & ex.Message

@@ -500,19 +500,19 @@ Partial Public Class TabedDatamain
         Dim Tc As TabControl = CType(sender, TabControl)
         Dim g As Graphics = e.Graphics
         Dim TabFont As Font = Tc.Font
-        Dim BackBrush As Brush = Brushes.Black
+        Dim TextBrush As Brush = Brushes.Black
         Dim TabBounds As RectangleF = CType(Tc.GetTabRect(e.Index), RectangleF)
 
         ' The selected tab is compared on every draw, so a change of selection only shows once the
         ' tabs are redrawn.
         If Tc.SelectedIndex = e.Index Then
             TabFont = New Font(TabFont, FontStyle.Bold)
-            BackBrush = Brushes.Blue
+            TextBrush = Brushes.Blue
 
         End If
         ' The caption is drawn inside the rectangle from GetTabRect, so long text wraps or is
         ' clipped to the tab's area.
-        g.DrawString(Tc.TabPages(e.Index).Text, TabFont, BackBrush, TabBounds)
+        g.DrawString(Tc.TabPages(e.Index).Text, TabFont, TextBrush, TabBounds)
         If TabFont IsNot Tc.Font Then TabFont.Dispose()
     End Sub
 
@@ -523,15 +523,15 @@ Partial Public Class TabedDatamain
         Dim Tc As TabControl = CType(sender, TabControl)
         Dim g As Graphics = e.Graphics
         Dim TabFont As Font = Tc.Font
-        Dim BackBrush As Brush = Brushes.Black
+        Dim TextBrush As Brush = Brushes.Black
         Dim TabBounds As RectangleF = CType(Tc.GetTabRect(e.Index), RectangleF)
 
         If Tc.SelectedIndex = e.Index Then
             TabFont = New Font(TabFont, FontStyle.Bold)
-            BackBrush = Brushes.Blue
+            TextBrush = Brushes.Blue
 
         End If
-        g.DrawString(Tc.TabPages(e.Index).Text, TabFont, BackBrush, TabBounds)
+        g.DrawString(Tc.TabPages(e.Index).Text, TabFont, TextBrush, TabBounds)
         If TabFont IsNot Tc.Font Then TabFont.Dispose()
     End Sub
 
@@ -542,15 +542,15 @@ Partial Public Class TabedDatamain
         Dim Tc As TabControl = CType(sender, TabControl)
         Dim g As Graphics = e.Graphics
         Dim TabFont As Font = Tc.Font
-        Dim BackBrush As Brush = Brushes.Black
+        Dim TextBrush As Brush = Brushes.Black
         Dim TabBounds As RectangleF = CType(Tc.GetTabRect(e.Index), RectangleF)
 
         If Tc.SelectedIndex = e.Index Then
             TabFont = New Font(TabFont, FontStyle.Bold)
-            BackBrush = Brushes.Blue
+            TextBrush = Brushes.Blue
 
         End If
-        g.DrawString(Tc.TabPages(e.Index).Text, TabFont, BackBrush, TabBounds)
+        g.DrawString(Tc.TabPages(e.Index).Text, TabFont, TextBrush, TabBounds)
         If TabFont IsNot Tc.Font Then TabFont.Dispose()
     End Sub
 
