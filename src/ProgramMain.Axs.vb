@@ -235,8 +235,8 @@ Partial Public Class ProgramMain
 
     ''' <summary>
     ''' Clicking the hub's LED refreshes the OutBack group box at once, as the poll's AXS part in
-    ''' SkipIt does. The hub's message from before the click leaves the error label; the other
-    ''' units' messages of the last poll stay.
+    ''' UpdateOptionalUnits does. The hub's message from before the click leaves the error label;
+    ''' the other units' messages of the last poll stay.
     ''' </summary>
     Private Sub ConectLedBoxOb_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConectLedBoxOb.Click
         If My.Settings.AddOutbackAXSCheckBox = True Then

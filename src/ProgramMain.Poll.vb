@@ -7,14 +7,16 @@ Partial Public Class ProgramMain
 
     ''' <summary>
     ''' This runs one polling cycle. It reads Classic 1 from the saved settings and fills its panel,
-    ''' then hands off to SkipIt for the AXS, Classic 2, Classic 3 and the combined totals.
+    ''' then hands off to UpdateOptionalUnits for the AXS, Classic 2, Classic 3 and the combined
+    ''' totals.
     ''' </summary>
     Public Sub Clasic1UpDate()
         ' Yellow marks a poll in progress. It becomes blue only on success, so a failed unit stays
         ' yellow.
         ConectLedBox1.Image = My.Resources.led_yellow
         ' All three watt totals are zeroed before any poll. A disabled or failed unit then adds 0
-        ' to the combined total in SkipIt, rather than a value left over from an earlier cycle.
+        ' to the combined total in UpdateOptionalUnits, rather than a value left over from an
+        ' earlier cycle.
         TWatts1 = 0
         TWatts2 = 0
         TWatts3 = 0
@@ -35,9 +37,9 @@ Partial Public Class ProgramMain
         If ReturnedRegisters1.Length = 151 Or ReturnedRegisters1.Length = 0 Then
             ExceptionMessageTextLabel.Text = ExceptionMessage1
             ErrorPicture_Box1.Visible = True
-            ' Exit Sub comes after SkipIt so that Classic 1's values are not read from a failed
-            ' array.
-            SkipIt()
+            ' Exit Sub comes after UpdateOptionalUnits so that Classic 1's values are not read
+            ' from a failed array.
+            UpdateOptionalUnits()
             Exit Sub
         Else
             ExceptionMessage1 = ""
@@ -109,8 +111,8 @@ Partial Public Class ProgramMain
             C1Data1.Text = TempDec1 & " V"
             '----------- Get Ago Watts Data  ---------------
             TempDec1 = ReturnedRegisters1(17)
-            ' TWatts1 is kept in a field rather than a local, because SkipIt adds it to the other
-            ' units' watts after they are polled.
+            ' TWatts1 is kept in a field rather than a local, because UpdateOptionalUnits adds it to
+            ' the other units' watts after they are polled.
             TWatts1 = TempDec1
             C1L2.Text = "Watts"
             C1Data2.Text = TWatts1 & " W"
@@ -162,16 +164,16 @@ Partial Public Class ProgramMain
             If My.Settings.AutoUseC1Aux1RadioCheck Then
                 AutoAux1_CheckIf()
             End If
-            SkipIt()
+            UpdateOptionalUnits()
         End If
     End Sub
 
     ''' <summary>
-    ''' SkipIt polls each optional unit in a fixed order: AXS, Classic 2, then Classic 3. Each
-    ''' enabled unit follows the same pattern of yellow, poll, then blue or an appended error line.
-    ''' A disabled unit gets the empty LED image.
+    ''' UpdateOptionalUnits polls each optional unit in a fixed order: AXS, Classic 2, then
+    ''' Classic 3. Each enabled unit follows the same pattern of yellow, poll, then blue or an
+    ''' appended error line. A disabled unit gets the empty LED image.
     ''' </summary>
-    Private Sub SkipIt()
+    Private Sub UpdateOptionalUnits()
         '-------------------- Tke Care of the ABSX --------------------------
         If My.Settings.AddOutbackAXSCheckBox = True Then
 
@@ -313,7 +315,7 @@ Partial Public Class ProgramMain
                 C2Data1.Text = TempDec2 & " V"
                 '----------- Get Ago Watts Data  ---------------
                 TempDec2 = ReturnedRegisters2(17)
-                ' TWatts2 is stored for the combined total in SkipIt.
+                ' TWatts2 is stored for the combined total in UpdateOptionalUnits.
                 TWatts2 = TempDec2
                 C2L2.Text = "Watts"
                 C2Data2.Text = TWatts2 & " W"
@@ -411,7 +413,7 @@ Partial Public Class ProgramMain
             C3Data1.Text = TempDec3 & " V"
             '----------- Get Ago Watts Data  ---------------
             TempDec3 = ReturnedRegisters3(17)
-            ' TWatts3 is stored for the combined total in SkipIt.
+            ' TWatts3 is stored for the combined total in UpdateOptionalUnits.
             TWatts3 = TempDec3
             C3L2.Text = "Watts"
             C3Data2.Text = TWatts3 & " W"
