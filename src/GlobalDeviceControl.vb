@@ -22,7 +22,7 @@ Module GlobalDeviceControl
     ''' Writes Mode as text to field 67 of the control block. Returns 0 without writing while
     ''' OB_Control_Block is 0.
     ''' </summary>
-    Friend Function Use_AC_Mode_Change(ByVal Mode As Integer) As Object
+    Friend Function Use_AC_Mode_Change(ByVal Mode As Integer) As Integer
         Dim Result As Integer = 0
         If OB_Control_Block <> 0 Then
             Result = WriteFieldWithString(OB_Control_Block, 67, CStr(Mode))
@@ -33,7 +33,7 @@ Module GlobalDeviceControl
     ''' <summary>
     ''' Same as Use_AC_Mode_Change, but writes field 70.
     ''' </summary>
-    Friend Function Charge_Mode_Change(ByVal Mode As Integer) As Object
+    Friend Function Charge_Mode_Change(ByVal Mode As Integer) As Integer
         Dim Result As Integer = 0
         If OB_Control_Block <> 0 Then
             Result = WriteFieldWithString(OB_Control_Block, 70, CStr(Mode))
@@ -44,7 +44,7 @@ Module GlobalDeviceControl
     ''' <summary>
     ''' Same as Use_AC_Mode_Change, but writes field 68.
     ''' </summary>
-    Friend Function Inverter_Mode_Change(ByVal Mode As Integer) As Object
+    Friend Function Inverter_Mode_Change(ByVal Mode As Integer) As Integer
         Dim Result As Integer = 0
         If OB_Control_Block <> 0 Then
             Result = WriteFieldWithString(OB_Control_Block, 68, CStr(Mode))
