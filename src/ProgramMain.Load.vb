@@ -458,7 +458,7 @@ Partial Public Class ProgramMain
     ''' Polling gate. Each tick runs one update and then re-arms the timer, so only one update runs
     ''' at a time.
     ''' </summary>
-    Private Sub myTimer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateTimer1.Tick
+    Private Sub UpdateTimer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateTimer1.Tick
 
         ' The timer is stopped before the update runs so the next interval is counted from the end
         ' of the update, not its start. A slow device round never has a second tick queued behind

@@ -538,7 +538,7 @@ Partial Public Class TabedDatamain
     ''' <summary>
     ''' Same caption drawing as MainTabControl1_DrawItem, for whichever TabControl raises it.
     ''' </summary>
-    Private Sub DataTabControl1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles AxsDataTabControl1.DrawItem
+    Private Sub AxsDataTabControl1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles AxsDataTabControl1.DrawItem
         Dim Tc As TabControl = CType(sender, TabControl)
         Dim g As Graphics = e.Graphics
         Dim TabFont As Font = Tc.Font
