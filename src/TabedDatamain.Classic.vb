@@ -328,7 +328,7 @@ Partial Public Class TabedDatamain
 
     Private Sub Classic3DataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Classic3DataGridView.CellContentClick
         Dim masterfieldnumber, passval As Integer
-        Dim warnresult As Object
+        Dim warnresult As DialogResult
         Dim rowvar As Short
         ' RowIndex >= 0 ignores clicks on the header row. The column is looked up by name, so
         ' reordering columns does not break the check.

@@ -100,8 +100,8 @@ Partial Public Class TabedDatamain
         ' e.RowIndex is -1 for the header row, so header clicks are ignored. VB's And does not
         ' short-circuit, so the column lookup by name still runs on header clicks.
         If e.RowIndex >= 0 And e.ColumnIndex = Block1DataGridView.Columns("Block1WriteColumn").Index Then
-            Dim dialogresults As Object
-            Dim numberofrows As Short
+            Dim dialogresults As DialogResult
+            Dim FieldIndex As Short
             ' Block is the zero-based block index sent to the write dialog. The grid for block N
             ' uses N - 1, which matches the tab-to-block mapping in GetActiveAXSTabfields.
             Dim Block As Integer = 0
@@ -112,8 +112,8 @@ Partial Public Class TabedDatamain
                 ' Grid rows start at 0, but the field array is read from index 1, so row 0 maps to
                 ' B1aryfieldsDataFields(1). A row index of 32767 or more overflows the Short and
                 ' throws OverflowException.
-                numberofrows = 1 + e.RowIndex
-                AxsFieldNum = GetfieldData.B1aryfieldsDataFields(numberofrows).AXSFieldNum
+                FieldIndex = 1 + e.RowIndex
+                AxsFieldNum = GetfieldData.B1aryfieldsDataFields(FieldIndex).AXSFieldNum
                 'if any Data  do the next
                 If GetIsFieldWrite(AxsFieldNum) = 1 Then
                     ' The warning is modal. Only Cancel stops the write; any other result goes on
@@ -126,10 +126,10 @@ Partial Public Class TabedDatamain
                     ' Every W value is assigned before Show. They come from the field array held
                     ' in memory, so no fresh read of the drive happens here.
                     WriteDataAXSDialog.Wblock = Block
-                    WriteDataAXSDialog.WAxsFieldNum = GetfieldData.B1aryfieldsDataFields(numberofrows).AXSFieldNum
-                    WriteDataAXSDialog.WFieldName = GetfieldData.B1aryfieldsDataFields(numberofrows).FieldName
-                    WriteDataAXSDialog.Wrawval = GetfieldData.B1aryfieldsDataFields(numberofrows).RawData
-                    WriteDataAXSDialog.Wfieldval = GetfieldData.B1aryfieldsDataFields(numberofrows).Value
+                    WriteDataAXSDialog.WAxsFieldNum = GetfieldData.B1aryfieldsDataFields(FieldIndex).AXSFieldNum
+                    WriteDataAXSDialog.WFieldName = GetfieldData.B1aryfieldsDataFields(FieldIndex).FieldName
+                    WriteDataAXSDialog.Wrawval = GetfieldData.B1aryfieldsDataFields(FieldIndex).RawData
+                    WriteDataAXSDialog.Wfieldval = GetfieldData.B1aryfieldsDataFields(FieldIndex).Value
                     ' Show is modeless, so this handler returns at once while the write dialog
                     ' stays open.
                     WriteDataAXSDialog.Show()
@@ -151,13 +151,13 @@ Partial Public Class TabedDatamain
 
             ' Zero-based index for the second grid. The remaining steps follow the Block1 handler.
             Dim Block As Integer = 1
-            Dim numberofrows As Short
+            Dim FieldIndex As Short
             Dim AxsFieldNum As Integer
-            Dim dialogresults As Object
-            numberofrows = 1 + e.RowIndex
+            Dim dialogresults As DialogResult
+            FieldIndex = 1 + e.RowIndex
             ' This lookup sits outside the Try, so an exception here is not shown on
             ' AxsErrorLabel1. The same holds for the handlers of blocks 3 to 10.
-            AxsFieldNum = GetfieldData.B2aryfieldsDataFields(numberofrows).AXSFieldNum
+            AxsFieldNum = GetfieldData.B2aryfieldsDataFields(FieldIndex).AXSFieldNum
             Try
                 'if any Data  do the next
 
@@ -168,10 +168,10 @@ Partial Public Class TabedDatamain
                         Exit Sub
                     End If
                     WriteDataAXSDialog.Wblock = Block
-                    WriteDataAXSDialog.WAxsFieldNum = GetfieldData.B2aryfieldsDataFields(numberofrows).AXSFieldNum
-                    WriteDataAXSDialog.WFieldName = GetfieldData.B2aryfieldsDataFields(numberofrows).FieldName
-                    WriteDataAXSDialog.Wrawval = GetfieldData.B2aryfieldsDataFields(numberofrows).RawData
-                    WriteDataAXSDialog.Wfieldval = GetfieldData.B2aryfieldsDataFields(numberofrows).Value
+                    WriteDataAXSDialog.WAxsFieldNum = GetfieldData.B2aryfieldsDataFields(FieldIndex).AXSFieldNum
+                    WriteDataAXSDialog.WFieldName = GetfieldData.B2aryfieldsDataFields(FieldIndex).FieldName
+                    WriteDataAXSDialog.Wrawval = GetfieldData.B2aryfieldsDataFields(FieldIndex).RawData
+                    WriteDataAXSDialog.Wfieldval = GetfieldData.B2aryfieldsDataFields(FieldIndex).Value
                     WriteDataAXSDialog.Show()
                 Else
                     MyDialogBoxForm.MyDialogBoxMsg = "Not Writable Error, Field " & AxsFieldNum
@@ -190,11 +190,11 @@ Partial Public Class TabedDatamain
 
             ' Zero-based index for the third grid.
             Dim Block As Integer = 2
-            Dim numberofrows As Short
+            Dim FieldIndex As Short
             Dim AxsFieldNum As Integer
-            Dim dialogresults As Object
-            numberofrows = 1 + e.RowIndex
-            AxsFieldNum = GetfieldData.B3aryfieldsDataFields(numberofrows).AXSFieldNum
+            Dim dialogresults As DialogResult
+            FieldIndex = 1 + e.RowIndex
+            AxsFieldNum = GetfieldData.B3aryfieldsDataFields(FieldIndex).AXSFieldNum
             Try
                 'if any Data  do the next
 
@@ -205,10 +205,10 @@ Partial Public Class TabedDatamain
                         Exit Sub
                     End If
                     WriteDataAXSDialog.Wblock = Block
-                    WriteDataAXSDialog.WAxsFieldNum = GetfieldData.B3aryfieldsDataFields(numberofrows).AXSFieldNum
-                    WriteDataAXSDialog.WFieldName = GetfieldData.B3aryfieldsDataFields(numberofrows).FieldName
-                    WriteDataAXSDialog.Wrawval = GetfieldData.B3aryfieldsDataFields(numberofrows).RawData
-                    WriteDataAXSDialog.Wfieldval = GetfieldData.B3aryfieldsDataFields(numberofrows).Value
+                    WriteDataAXSDialog.WAxsFieldNum = GetfieldData.B3aryfieldsDataFields(FieldIndex).AXSFieldNum
+                    WriteDataAXSDialog.WFieldName = GetfieldData.B3aryfieldsDataFields(FieldIndex).FieldName
+                    WriteDataAXSDialog.Wrawval = GetfieldData.B3aryfieldsDataFields(FieldIndex).RawData
+                    WriteDataAXSDialog.Wfieldval = GetfieldData.B3aryfieldsDataFields(FieldIndex).Value
                     WriteDataAXSDialog.Show()
                 Else
                     MyDialogBoxForm.MyDialogBoxMsg = "Not Writable Error, Field " & AxsFieldNum
@@ -228,11 +228,11 @@ Partial Public Class TabedDatamain
             ' Zero-based index for the fourth grid.
             Dim Block As Integer = 3
 
-            Dim numberofrows As Short
+            Dim FieldIndex As Short
             Dim AxsFieldNum As Integer
-            Dim dialogresults As Object
-            numberofrows = 1 + e.RowIndex
-            AxsFieldNum = GetfieldData.B4aryfieldsDataFields(numberofrows).AXSFieldNum
+            Dim dialogresults As DialogResult
+            FieldIndex = 1 + e.RowIndex
+            AxsFieldNum = GetfieldData.B4aryfieldsDataFields(FieldIndex).AXSFieldNum
             Try
                 'if any Data  do the next
 
@@ -243,10 +243,10 @@ Partial Public Class TabedDatamain
                         Exit Sub
                     End If
                     WriteDataAXSDialog.Wblock = Block
-                    WriteDataAXSDialog.WAxsFieldNum = GetfieldData.B4aryfieldsDataFields(numberofrows).AXSFieldNum
-                    WriteDataAXSDialog.WFieldName = GetfieldData.B4aryfieldsDataFields(numberofrows).FieldName
-                    WriteDataAXSDialog.Wrawval = GetfieldData.B4aryfieldsDataFields(numberofrows).RawData
-                    WriteDataAXSDialog.Wfieldval = GetfieldData.B4aryfieldsDataFields(numberofrows).Value
+                    WriteDataAXSDialog.WAxsFieldNum = GetfieldData.B4aryfieldsDataFields(FieldIndex).AXSFieldNum
+                    WriteDataAXSDialog.WFieldName = GetfieldData.B4aryfieldsDataFields(FieldIndex).FieldName
+                    WriteDataAXSDialog.Wrawval = GetfieldData.B4aryfieldsDataFields(FieldIndex).RawData
+                    WriteDataAXSDialog.Wfieldval = GetfieldData.B4aryfieldsDataFields(FieldIndex).Value
                     WriteDataAXSDialog.Show()
                 Else
                     MyDialogBoxForm.MyDialogBoxMsg = "Not Writable Error, Field " & AxsFieldNum
@@ -266,11 +266,11 @@ Partial Public Class TabedDatamain
             ' Zero-based index for the fifth grid.
             Dim Block As Integer = 4
 
-            Dim numberofrows As Short
+            Dim FieldIndex As Short
             Dim AxsFieldNum As Integer
-            Dim dialogresults As Object
-            numberofrows = 1 + e.RowIndex
-            AxsFieldNum = GetfieldData.B5aryfieldsDataFields(numberofrows).AXSFieldNum
+            Dim dialogresults As DialogResult
+            FieldIndex = 1 + e.RowIndex
+            AxsFieldNum = GetfieldData.B5aryfieldsDataFields(FieldIndex).AXSFieldNum
             Try
                 'if any Data  do the next
 
@@ -281,10 +281,10 @@ Partial Public Class TabedDatamain
                         Exit Sub
                     End If
                     WriteDataAXSDialog.Wblock = Block
-                    WriteDataAXSDialog.WAxsFieldNum = GetfieldData.B5aryfieldsDataFields(numberofrows).AXSFieldNum
-                    WriteDataAXSDialog.WFieldName = GetfieldData.B5aryfieldsDataFields(numberofrows).FieldName
-                    WriteDataAXSDialog.Wrawval = GetfieldData.B5aryfieldsDataFields(numberofrows).RawData
-                    WriteDataAXSDialog.Wfieldval = GetfieldData.B5aryfieldsDataFields(numberofrows).Value
+                    WriteDataAXSDialog.WAxsFieldNum = GetfieldData.B5aryfieldsDataFields(FieldIndex).AXSFieldNum
+                    WriteDataAXSDialog.WFieldName = GetfieldData.B5aryfieldsDataFields(FieldIndex).FieldName
+                    WriteDataAXSDialog.Wrawval = GetfieldData.B5aryfieldsDataFields(FieldIndex).RawData
+                    WriteDataAXSDialog.Wfieldval = GetfieldData.B5aryfieldsDataFields(FieldIndex).Value
                     WriteDataAXSDialog.Show()
                 Else
                     MyDialogBoxForm.MyDialogBoxMsg = "Not Writable Error, Field " & AxsFieldNum
@@ -304,11 +304,11 @@ Partial Public Class TabedDatamain
             ' Zero-based index for the sixth grid.
             Dim Block As Integer = 5
 
-            Dim numberofrows As Short
+            Dim FieldIndex As Short
             Dim AxsFieldNum As Integer
-            Dim dialogresults As Object
-            numberofrows = 1 + e.RowIndex
-            AxsFieldNum = GetfieldData.B6aryfieldsDataFields(numberofrows).AXSFieldNum
+            Dim dialogresults As DialogResult
+            FieldIndex = 1 + e.RowIndex
+            AxsFieldNum = GetfieldData.B6aryfieldsDataFields(FieldIndex).AXSFieldNum
             Try
                 'if any Data  do the next
 
@@ -319,10 +319,10 @@ Partial Public Class TabedDatamain
                         Exit Sub
                     End If
                     WriteDataAXSDialog.Wblock = Block
-                    WriteDataAXSDialog.WAxsFieldNum = GetfieldData.B6aryfieldsDataFields(numberofrows).AXSFieldNum
-                    WriteDataAXSDialog.WFieldName = GetfieldData.B6aryfieldsDataFields(numberofrows).FieldName
-                    WriteDataAXSDialog.Wrawval = GetfieldData.B6aryfieldsDataFields(numberofrows).RawData
-                    WriteDataAXSDialog.Wfieldval = GetfieldData.B6aryfieldsDataFields(numberofrows).Value
+                    WriteDataAXSDialog.WAxsFieldNum = GetfieldData.B6aryfieldsDataFields(FieldIndex).AXSFieldNum
+                    WriteDataAXSDialog.WFieldName = GetfieldData.B6aryfieldsDataFields(FieldIndex).FieldName
+                    WriteDataAXSDialog.Wrawval = GetfieldData.B6aryfieldsDataFields(FieldIndex).RawData
+                    WriteDataAXSDialog.Wfieldval = GetfieldData.B6aryfieldsDataFields(FieldIndex).Value
                     WriteDataAXSDialog.Show()
                 Else
                     MyDialogBoxForm.MyDialogBoxMsg = "Not Writable Error, Field " & AxsFieldNum
@@ -342,11 +342,11 @@ Partial Public Class TabedDatamain
             ' Zero-based index for the seventh grid.
             Dim Block As Integer = 6
 
-            Dim numberofrows As Short
+            Dim FieldIndex As Short
             Dim AxsFieldNum As Integer
-            Dim dialogresults As Object
-            numberofrows = 1 + e.RowIndex
-            AxsFieldNum = GetfieldData.B7aryfieldsDataFields(numberofrows).AXSFieldNum
+            Dim dialogresults As DialogResult
+            FieldIndex = 1 + e.RowIndex
+            AxsFieldNum = GetfieldData.B7aryfieldsDataFields(FieldIndex).AXSFieldNum
             Try
                 'if any Data  do the next
 
@@ -357,10 +357,10 @@ Partial Public Class TabedDatamain
                         Exit Sub
                     End If
                     WriteDataAXSDialog.Wblock = Block
-                    WriteDataAXSDialog.WAxsFieldNum = GetfieldData.B7aryfieldsDataFields(numberofrows).AXSFieldNum
-                    WriteDataAXSDialog.WFieldName = GetfieldData.B7aryfieldsDataFields(numberofrows).FieldName
-                    WriteDataAXSDialog.Wrawval = GetfieldData.B7aryfieldsDataFields(numberofrows).RawData
-                    WriteDataAXSDialog.Wfieldval = GetfieldData.B7aryfieldsDataFields(numberofrows).Value
+                    WriteDataAXSDialog.WAxsFieldNum = GetfieldData.B7aryfieldsDataFields(FieldIndex).AXSFieldNum
+                    WriteDataAXSDialog.WFieldName = GetfieldData.B7aryfieldsDataFields(FieldIndex).FieldName
+                    WriteDataAXSDialog.Wrawval = GetfieldData.B7aryfieldsDataFields(FieldIndex).RawData
+                    WriteDataAXSDialog.Wfieldval = GetfieldData.B7aryfieldsDataFields(FieldIndex).Value
                     WriteDataAXSDialog.Show()
                 Else
                     MyDialogBoxForm.MyDialogBoxMsg = "Not Writable Error, Field " & AxsFieldNum
@@ -380,11 +380,11 @@ Partial Public Class TabedDatamain
             ' Zero-based index for the eighth grid.
             Dim Block As Integer = 7
 
-            Dim numberofrows As Short
+            Dim FieldIndex As Short
             Dim AxsFieldNum As Integer
-            Dim dialogresults As Object
-            numberofrows = 1 + e.RowIndex
-            AxsFieldNum = GetfieldData.B8aryfieldsDataFields(numberofrows).AXSFieldNum
+            Dim dialogresults As DialogResult
+            FieldIndex = 1 + e.RowIndex
+            AxsFieldNum = GetfieldData.B8aryfieldsDataFields(FieldIndex).AXSFieldNum
             Try
                 'if any Data  do the next
 
@@ -395,10 +395,10 @@ Partial Public Class TabedDatamain
                         Exit Sub
                     End If
                     WriteDataAXSDialog.Wblock = Block
-                    WriteDataAXSDialog.WAxsFieldNum = GetfieldData.B8aryfieldsDataFields(numberofrows).AXSFieldNum
-                    WriteDataAXSDialog.WFieldName = GetfieldData.B8aryfieldsDataFields(numberofrows).FieldName
-                    WriteDataAXSDialog.Wrawval = GetfieldData.B8aryfieldsDataFields(numberofrows).RawData
-                    WriteDataAXSDialog.Wfieldval = GetfieldData.B8aryfieldsDataFields(numberofrows).Value
+                    WriteDataAXSDialog.WAxsFieldNum = GetfieldData.B8aryfieldsDataFields(FieldIndex).AXSFieldNum
+                    WriteDataAXSDialog.WFieldName = GetfieldData.B8aryfieldsDataFields(FieldIndex).FieldName
+                    WriteDataAXSDialog.Wrawval = GetfieldData.B8aryfieldsDataFields(FieldIndex).RawData
+                    WriteDataAXSDialog.Wfieldval = GetfieldData.B8aryfieldsDataFields(FieldIndex).Value
                     WriteDataAXSDialog.Show()
                 Else
                     MyDialogBoxForm.MyDialogBoxMsg = "Not Writable Error, Field " & AxsFieldNum
@@ -419,11 +419,11 @@ Partial Public Class TabedDatamain
             Dim Block As Integer = 8
 
 
-            Dim numberofrows As Short
+            Dim FieldIndex As Short
             Dim AxsFieldNum As Integer
-            Dim dialogresults As Object
-            numberofrows = 1 + e.RowIndex
-            AxsFieldNum = GetfieldData.B9aryfieldsDataFields(numberofrows).AXSFieldNum
+            Dim dialogresults As DialogResult
+            FieldIndex = 1 + e.RowIndex
+            AxsFieldNum = GetfieldData.B9aryfieldsDataFields(FieldIndex).AXSFieldNum
             Try
                 'if any Data  do the next
 
@@ -434,10 +434,10 @@ Partial Public Class TabedDatamain
                         Exit Sub
                     End If
                     WriteDataAXSDialog.Wblock = Block
-                    WriteDataAXSDialog.WAxsFieldNum = GetfieldData.B9aryfieldsDataFields(numberofrows).AXSFieldNum
-                    WriteDataAXSDialog.WFieldName = GetfieldData.B9aryfieldsDataFields(numberofrows).FieldName
-                    WriteDataAXSDialog.Wrawval = GetfieldData.B9aryfieldsDataFields(numberofrows).RawData
-                    WriteDataAXSDialog.Wfieldval = GetfieldData.B9aryfieldsDataFields(numberofrows).Value
+                    WriteDataAXSDialog.WAxsFieldNum = GetfieldData.B9aryfieldsDataFields(FieldIndex).AXSFieldNum
+                    WriteDataAXSDialog.WFieldName = GetfieldData.B9aryfieldsDataFields(FieldIndex).FieldName
+                    WriteDataAXSDialog.Wrawval = GetfieldData.B9aryfieldsDataFields(FieldIndex).RawData
+                    WriteDataAXSDialog.Wfieldval = GetfieldData.B9aryfieldsDataFields(FieldIndex).Value
                     WriteDataAXSDialog.Show()
                 Else
                     MyDialogBoxForm.MyDialogBoxMsg = "Not Writable Error, Field " & AxsFieldNum
@@ -458,11 +458,11 @@ Partial Public Class TabedDatamain
             ' GetActiveAXSTabfields.
             Dim Block As Integer = 9
 
-            Dim numberofrows As Short
+            Dim FieldIndex As Short
             Dim AxsFieldNum As Integer
-            Dim dialogresults As Object
-            numberofrows = 1 + e.RowIndex
-            AxsFieldNum = GetfieldData.B10aryfieldsDataFields(numberofrows).AXSFieldNum
+            Dim dialogresults As DialogResult
+            FieldIndex = 1 + e.RowIndex
+            AxsFieldNum = GetfieldData.B10aryfieldsDataFields(FieldIndex).AXSFieldNum
             Try
                 'if any Data  do the next
 
@@ -474,10 +474,10 @@ Partial Public Class TabedDatamain
                         Exit Sub
                     End If
                     WriteDataAXSDialog.Wblock = Block
-                    WriteDataAXSDialog.WAxsFieldNum = GetfieldData.B10aryfieldsDataFields(numberofrows).AXSFieldNum
-                    WriteDataAXSDialog.WFieldName = GetfieldData.B10aryfieldsDataFields(numberofrows).FieldName
-                    WriteDataAXSDialog.Wrawval = GetfieldData.B10aryfieldsDataFields(numberofrows).RawData
-                    WriteDataAXSDialog.Wfieldval = GetfieldData.B10aryfieldsDataFields(numberofrows).Value
+                    WriteDataAXSDialog.WAxsFieldNum = GetfieldData.B10aryfieldsDataFields(FieldIndex).AXSFieldNum
+                    WriteDataAXSDialog.WFieldName = GetfieldData.B10aryfieldsDataFields(FieldIndex).FieldName
+                    WriteDataAXSDialog.Wrawval = GetfieldData.B10aryfieldsDataFields(FieldIndex).RawData
+                    WriteDataAXSDialog.Wfieldval = GetfieldData.B10aryfieldsDataFields(FieldIndex).Value
                     WriteDataAXSDialog.Show()
                 Else
                     MyDialogBoxForm.MyDialogBoxMsg = "Not Writable Error, Field " & AxsFieldNum
