@@ -492,11 +492,12 @@ Partial Public Class TabedDatamain
     End Sub
 
     ''' <summary>
-    ''' Paints only the tab caption: the selected tab in bold blue and the others in black in the
-    ''' control's font. DrawItem is raised only when the TabControl's DrawMode is owner drawn, as
+    ''' Paints only the tab caption of the three tab controls: the selected tab in bold blue and
+    ''' the others in black in the control's font. DrawItem is raised only when the TabControl's DrawMode is owner drawn, as
     ''' TabedDatamain_Load sets it.
     ''' </summary>
-    Private Sub MainTabControl1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles MainTabControl1.DrawItem
+    Private Sub TabControls_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) _
+            Handles MainTabControl1.DrawItem, ClassicFeildTabControl1.DrawItem, AxsDataTabControl1.DrawItem
         Dim Tc As TabControl = CType(sender, TabControl)
         Dim g As Graphics = e.Graphics
         Dim TabFont As Font = Tc.Font
@@ -512,44 +513,6 @@ Partial Public Class TabedDatamain
         End If
         ' The caption is drawn inside the rectangle from GetTabRect, so long text wraps or is
         ' clipped to the tab's area.
-        g.DrawString(Tc.TabPages(e.Index).Text, TabFont, TextBrush, TabBounds)
-        If TabFont IsNot Tc.Font Then TabFont.Dispose()
-    End Sub
-
-    ''' <summary>
-    ''' Same caption drawing as MainTabControl1_DrawItem, for whichever TabControl raises it.
-    ''' </summary>
-    Private Sub ClassicFeildTabControl1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles ClassicFeildTabControl1.DrawItem
-        Dim Tc As TabControl = CType(sender, TabControl)
-        Dim g As Graphics = e.Graphics
-        Dim TabFont As Font = Tc.Font
-        Dim TextBrush As Brush = Brushes.Black
-        Dim TabBounds As RectangleF = CType(Tc.GetTabRect(e.Index), RectangleF)
-
-        If Tc.SelectedIndex = e.Index Then
-            TabFont = New Font(TabFont, FontStyle.Bold)
-            TextBrush = Brushes.Blue
-
-        End If
-        g.DrawString(Tc.TabPages(e.Index).Text, TabFont, TextBrush, TabBounds)
-        If TabFont IsNot Tc.Font Then TabFont.Dispose()
-    End Sub
-
-    ''' <summary>
-    ''' Same caption drawing as MainTabControl1_DrawItem, for whichever TabControl raises it.
-    ''' </summary>
-    Private Sub AxsDataTabControl1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles AxsDataTabControl1.DrawItem
-        Dim Tc As TabControl = CType(sender, TabControl)
-        Dim g As Graphics = e.Graphics
-        Dim TabFont As Font = Tc.Font
-        Dim TextBrush As Brush = Brushes.Black
-        Dim TabBounds As RectangleF = CType(Tc.GetTabRect(e.Index), RectangleF)
-
-        If Tc.SelectedIndex = e.Index Then
-            TabFont = New Font(TabFont, FontStyle.Bold)
-            TextBrush = Brushes.Blue
-
-        End If
         g.DrawString(Tc.TabPages(e.Index).Text, TabFont, TextBrush, TabBounds)
         If TabFont IsNot Tc.Font Then TabFont.Dispose()
     End Sub
