@@ -234,29 +234,16 @@ Partial Public Class ProgramMain
     End Sub
 
     ''' <summary>
-    ''' Clicking the hub's LED refreshes the OutBack group box at once, as the poll's AXS part in
-    ''' UpdateOptionalUnits does. The hub's message from before the click leaves the error label;
+    ''' Clicking the hub's LED refreshes the OutBack group box at once with the poll's AXS part,
+    ''' UpdateAxsUnit. The hub's message from before the click leaves the error label;
     ''' the other units' messages of the last poll stay.
     ''' </summary>
     Private Sub ConectLedBoxOb_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConectLedBoxOb.Click
-        If My.Settings.AddOutbackAXSCheckBox = True Then
-            If ExceptionMessageOb <> "" Then
-                ExceptionMessageTextLabel.Text = ExceptionMessageTextLabel.Text.Replace(ExceptionMessageOb, "").Replace(vbCrLf & vbCrLf, vbCrLf).Trim(ControlChars.Cr, ControlChars.Lf)
-            End If
-            ConectLedBoxOb.Image = My.Resources.led_yellow
-            ExceptionMessageOb = ""
-            GetAXSData()
-            If ExceptionMessageOb = "" Then
-                ConectLedBoxOb.Image = My.Resources.led_blue
-            ElseIf ExceptionMessageTextLabel.Text = "" Then
-                ExceptionMessageTextLabel.Text = ExceptionMessageOb
-            Else
-                ExceptionMessageTextLabel.Text = ExceptionMessageTextLabel.Text & vbCrLf & ExceptionMessageOb
-            End If
-            ErrorPicture_Box1.Visible = ExceptionMessageTextLabel.Text <> ""
-        Else
-            ConectLedBoxOb.Image = My.Resources.led_none
+        If My.Settings.AddOutbackAXSCheckBox = True And ExceptionMessageOb <> "" Then
+            ExceptionMessageTextLabel.Text = ExceptionMessageTextLabel.Text.Replace(ExceptionMessageOb, "").Replace(vbCrLf & vbCrLf, vbCrLf).Trim(ControlChars.Cr, ControlChars.Lf)
         End If
+        UpdateAxsUnit()
+        If My.Settings.AddOutbackAXSCheckBox = True Then ErrorPicture_Box1.Visible = ExceptionMessageTextLabel.Text <> ""
     End Sub
 
 

@@ -169,11 +169,10 @@ Partial Public Class ProgramMain
     End Sub
 
     ''' <summary>
-    ''' UpdateOptionalUnits polls each optional unit in a fixed order: AXS, Classic 2, then
-    ''' Classic 3. Each enabled unit follows the same pattern of yellow, poll, then blue or an
-    ''' appended error line. A disabled unit gets the empty LED image.
+    ''' The poll's AXS part: yellow, GetAXSData, then blue or its message appended to the error
+    ''' label; the empty LED when no hub is set up.
     ''' </summary>
-    Private Sub UpdateOptionalUnits()
+    Private Sub UpdateAxsUnit()
         '-------------------- Tke Care of the ABSX --------------------------
         If My.Settings.AddOutbackAXSCheckBox = True Then
 
@@ -196,6 +195,15 @@ Partial Public Class ProgramMain
         Else    ' Do Not Look For AXS
             ConectLedBoxOb.Image = My.Resources.led_none
         End If
+    End Sub
+
+    ''' <summary>
+    ''' UpdateOptionalUnits polls each optional unit in a fixed order: AXS, Classic 2, then
+    ''' Classic 3. Each enabled unit follows the same pattern of yellow, poll, then blue or an
+    ''' appended error line. A disabled unit gets the empty LED image.
+    ''' </summary>
+    Private Sub UpdateOptionalUnits()
+        UpdateAxsUnit()
         '-------------------- Done With the AXS --------------------------
         '-------------------- Tke Care of the second Classic --------------------------
         If My.Settings.AddSecondClassic_Check Then
