@@ -185,8 +185,9 @@ Module GetfieldData
             Dim Head As UShort() = AxsMaster.ReadHoldingRegisters(CUShort(Address), 2)
             If Head(0) = 65535 Then Exit While
             aryBlockDatafields(Found).DeviceId = Head(0)
+            Dim TypeRow As Integer = BlockTypeRow(Head(0))
             aryBlockDatafields(Found).DeviceName = "Unknown Block"
-            If BlockTypeRow(Head(0)) >= 0 Then aryBlockDatafields(Found).DeviceName = BlockTypes(BlockTypeRow(Head(0)), 1)
+            If TypeRow >= 0 Then aryBlockDatafields(Found).DeviceName = BlockTypes(TypeRow, 1)
             aryBlockDatafields(Found).StartAddress = Address
             aryBlockDatafields(Found).fieldsInBlock = Head(1) + 2
             aryBlockDatafields(Found).EndAddress = Address + Head(1) + 1
@@ -317,8 +318,9 @@ Public Class UpdateAxsDataClass
                     Throw New System.IO.IOException(ExceptionMessageAXS)
                 End If
                 If IsControlBlock(aryBlockDatafields(Index).DeviceId) Then OB_Control_Block = Index + 1
-                If Code = 0 And LayoutCode(aryBlockDatafields(Index).DeviceId) <> 0 Then
-                    Code = LayoutCode(aryBlockDatafields(Index).DeviceId)
+                Dim Layout As Integer = LayoutCode(aryBlockDatafields(Index).DeviceId)
+                If Code = 0 And Layout <> 0 Then
+                    Code = Layout
                     FirstInverter_Data_BlockNum = Index + 1
                 End If
             Next
