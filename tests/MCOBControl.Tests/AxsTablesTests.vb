@@ -3,7 +3,7 @@ Public Class AxsTablesTests
 
     ''' <summary>Clicks the write button of a block grid's row.</summary>
     Private Shared Sub ClickWrite(ByVal Grid As DataGridView, ByVal Row As Integer)
-        ClassicTablesTests.Raise(Grid, "OnCellContentClick", New DataGridViewCellEventArgs(3, Row))
+        Raise(Grid, "OnCellContentClick", New DataGridViewCellEventArgs(3, Row))
     End Sub
 
     <Fact>

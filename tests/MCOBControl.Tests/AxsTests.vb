@@ -32,11 +32,6 @@ Public Class AxsTests
         End Try
     End Sub
 
-    ''' <summary>Raises a control's event as a user would, e.g. "OnClick".</summary>
-    Private Sub Raise(ByVal Target As Control, ByVal OnEvent As String)
-        GetType(Control).GetMethod(OnEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub FxPanelShowsTheInverterReadings()
         OnHub("fx", Sub(S, Main)
@@ -84,7 +79,7 @@ Public Class AxsTests
                         Main.GetAXSData()
                         MCOBControl.DisconnectAXS()
                         S.SetField(2, 48, 30)
-                        Raise(Main.ConectLedBoxOb, "OnClick")
+                        Raise(Main.ConectLedBoxOb, "OnClick", EventArgs.Empty)
                         Assert.Equal("86 F", Main.ObDataAuxTemp.Text)
                         Assert.Equal("", Main.ExceptionMessageTextLabel.Text)
                     End Sub)
@@ -94,11 +89,11 @@ Public Class AxsTests
     Public Sub StoppedHubIsReportedAtItsAddressUntilItAnswers()
         OnHub("fx", Sub(S, Main)
                         S.Stop()
-                        Raise(Main.ConectLedBoxOb, "OnClick")
+                        Raise(Main.ConectLedBoxOb, "OnClick", EventArgs.Empty)
                         Assert.Equal("OutBack AXS Not Available No Device Found At  Ip/Port  127.0.0.1:" & MySettings.Default.OutbackAXSPort, Main.ExceptionMessageTextLabel.Text)
                         Dim Again As New DeviceStandIn.AxsStandIn(MySettings.Default.OutbackAXSPort, "fx")
                         Again.Start()
-                        Raise(Main.ConectLedBoxOb, "OnClick")
+                        Raise(Main.ConectLedBoxOb, "OnClick", EventArgs.Empty)
                         Again.Stop()
                         Assert.Equal("", Main.ExceptionMessageTextLabel.Text)
                     End Sub)
@@ -114,7 +109,7 @@ Public Class AxsTests
                         Assert.Equal(1, MCOBControl.Use_AC_Mode_Change(2))
                         Assert.Equal(1, MCOBControl.Inverter_Mode_Change(2))
                         Assert.Equal(-3, MCOBControl.Charge_Mode_Change(4))
-                        Raise(Dialog.ObControlGroupBox, "OnDoubleClick")
+                        Raise(Dialog.ObControlGroupBox, "OnDoubleClick", EventArgs.Empty)
                         Assert.True(Dialog.ObUseAcNoRadio.Checked And Dialog.ObInverterSearchRadio.Checked)
                         Dialog.Close()
                         Main.UpdateTimer1.Stop()
@@ -132,7 +127,7 @@ Public Class AxsTests
                         Dim Dialog As MCOBControl.DeviceControlDialog = MyProject.Forms.DeviceControlDialog
                         Dialog.Show()
                         S.Registers.Clear()
-                        Raise(Dialog.ObControlGroupBox, "OnDoubleClick")
+                        Raise(Dialog.ObControlGroupBox, "OnDoubleClick", EventArgs.Empty)
                         Assert.StartsWith("Update Data Error", Ui.Messages.Last())
                         Dialog.C1ControlAux1OffRadio.Checked = True
                         Assert.Equal(&H1, CInt(C.Reg(4164)))

@@ -23,11 +23,6 @@ Public Class ClassicTablesTests
                End Sub)
     End Sub
 
-    ''' <summary>Calls a control's protected On... method, as the control does for the user's action.</summary>
-    Friend Shared Sub Raise(ByVal Target As Control, ByVal Method As String, ByVal Args As EventArgs)
-        Target.GetType().GetMethod(Method, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).Invoke(Target, {Args})
-    End Sub
-
     <Fact>
     Public Sub GetClassicDataFillsTheThreeTabsAndNamesTheModel()
         WithWindow("127.0.0.1", Sub(T, S)

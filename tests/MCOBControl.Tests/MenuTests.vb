@@ -6,7 +6,7 @@ Public Class MenuTests
     Public Sub SettingsPictureMouseUpOpensMenu()
         Ui.Run(Sub()
                    Dim Picture As PictureBox = MyProject.Forms.ProgramMain.SettingsPictureBox1
-                   GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Picture, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+                   Raise(Picture, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
                    Assert.True(MyProject.Forms.MainMenu.Visible)
                    MyProject.Forms.MainMenu.Close()
                End Sub)

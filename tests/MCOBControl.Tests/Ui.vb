@@ -45,6 +45,11 @@ Public Module Ui
         Return True
     End Function
 
+    ''' <summary>Calls a control's protected On... method, as the control does for the user's action.</summary>
+    Public Sub Raise(ByVal Target As Control, ByVal Method As String, ByVal Args As EventArgs)
+        Target.GetType().GetMethod(Method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Target, {Args})
+    End Sub
+
     ''' <summary>Each test starts from the default settings, whatever an earlier test or run saved.</summary>
     Public Class DefaultSettingsAttribute
         Inherits Xunit.Sdk.BeforeAfterTestAttribute
